@@ -1,0 +1,64 @@
+Imports System.Threading
+Imports WindowsApplication1.My
+
+''' <summary>
+''' Starts the program once for all tests, the way its Main does, on a thread of its own, and
+''' runs test code on that thread, where its forms live.
+''' </summary>
+Friend Module Program
+    Private mainForm As Form
+
+    Private Sub Start()
+        Dim ui As New Thread(Sub() Call New MyApplication().Run(New String() {}))
+        ui.IsBackground = True
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.Start()
+        Dim waited As Integer
+        Do Until mainForm IsNot Nothing AndAlso mainForm.IsHandleCreated AndAlso mainForm.Visible
+            If waited > 60000 Then Throw New TimeoutException("The program did not start.")
+            Thread.Sleep(100)
+            waited += 100
+            mainForm = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) TypeOf f Is frmDrawing)
+        Loop
+    End Sub
+
+    ''' <summary>Runs code on the program's thread and hands back its result.</summary>
+    Public Function OnUi(Of T)(ByVal code As Func(Of T)) As T
+        SyncLock GetType(Program)
+            If mainForm Is Nothing Then Start()
+        End SyncLock
+        Return CType(mainForm.Invoke(code), T)
+    End Function
+
+    Public Sub OnUi(ByVal code As Action)
+        OnUi(Function()
+                 code()
+                 Return True
+             End Function)
+    End Sub
+
+    ''' <summary>The program's default form instances (My.Forms); use them inside OnUi only.</summary>
+    Public ReadOnly Property Forms As MyProject.MyForms
+        Get
+            Return MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Lets the program's timers and painting run for a while.</summary>
+    Public Sub Wait(ByVal milliseconds As Integer)
+        Thread.Sleep(milliseconds)
+        OnUi(Sub() Application.DoEvents())
+    End Sub
+
+    ''' <summary>Drives the pointer and keyboard as a user does (xdotool).</summary>
+    Public Sub Xdotool(ByVal arguments As String)
+        Using p As Process = Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False})
+            p.WaitForExit()
+        End Using
+        Thread.Sleep(150)
+    End Sub
+
+    Public Function OpenForm(Of T As Form)() As T
+        Return OnUi(Function() Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible))
+    End Function
+End Module
