@@ -62,3 +62,34 @@ Friend Module Program
         Return OnUi(Function() Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible))
     End Function
 End Module
+
+Friend Module Input
+    ''' <summary>The colour the overlay is cleared to, which makes it see-through.</summary>
+    Public ReadOnly KeyColor As Color = Color.FromArgb(254, 255, 255)
+
+    ''' <summary>Clicks a control where it is on the screen.</summary>
+    Public Sub Click(ByVal control As Func(Of Control), Optional ByVal button As Integer = 1)
+        Dim p As Point = OnUi(Function() control().PointToScreen(New Point(control().Width \ 2, control().Height \ 2)))
+        Xdotool(String.Format("mousemove {0} {1} click {2}", p.X, p.Y, button))
+        Wait(300)
+    End Sub
+
+    ''' <summary>Drags along a row of the screen with a button held.</summary>
+    Public Sub Drag(ByVal button As Integer, ByVal x1 As Integer, ByVal y1 As Integer, ByVal x2 As Integer, ByVal y2 As Integer)
+        Xdotool(String.Format("mousemove {0} {1} mousedown {2}", x1, y1, button))
+        For i As Integer = 1 To 8
+            Xdotool(String.Format("mousemove {0} {1}", x1 + (x2 - x1) * i \ 8, y1 + (y2 - y1) * i \ 8))
+        Next
+        Xdotool("mouseup " & button)
+    End Sub
+
+    Public Function ScreenPixel(ByVal x As Integer, ByVal y As Integer) As Color
+        Wait(200)
+        Using b As New Bitmap(1, 1)
+            Using g As Graphics = Graphics.FromImage(b)
+                g.CopyFromScreen(x, y, 0, 0, New Size(1, 1))
+            End Using
+            Return b.GetPixel(0, 0)
+        End Using
+    End Function
+End Module

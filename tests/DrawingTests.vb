@@ -1,0 +1,87 @@
+<Collection("Program")>
+Public Class DrawingTests
+    Private Const Row As Integer = 760
+
+    Public Sub New()
+        OnUi(Sub()
+                 Forms.frmMenu.HideMenuItems()
+                 Forms.frmMenu.Hide()
+             End Sub)
+        Xdotool("keydown ctrl+shift keydown alt keyup alt keyup ctrl+shift")
+    End Sub
+
+    Private Sub DrawLine(ByVal button As Integer, ByVal x1 As Integer, ByVal x2 As Integer)
+        Xdotool(String.Format("mousemove {0} {1} keydown ctrl+shift", x1, Row))
+        Wait(300)
+        Drag(button, x1, Row, x2, Row)
+        Xdotool("keyup ctrl+shift")
+    End Sub
+
+    <Fact>
+    Public Sub LeftDragWithCtrlShiftDrawsInPenColourWithPenCursor()
+        Xdotool("mousemove 100 760 keydown ctrl+shift")
+        Wait(300)
+        Xdotool("mousedown 1")
+        For x As Integer = 120 To 200 Step 20
+            Xdotool(String.Format("mousemove {0} {1}", x, Row))
+        Next
+        Wait(300)
+        Dim cursor As Boolean = OnUi(Function() Forms.frmDrawing.Cursor Is Forms.frmDrawing.PenCursor)
+        Xdotool("mouseup 1 keyup ctrl+shift")
+        Assert.True(cursor)
+        Assert.Equal(OnUi(Function() Forms.frmDrawing.Pencil.Color.ToArgb()), ScreenPixel(170, Row).ToArgb())
+        Assert.False(OnUi(Function() Forms.frmDrawing.UsingPen))
+    End Sub
+
+    <Fact>
+    Public Sub RightDragErasesWhatItCrosses()
+        DrawLine(1, 300, 500)
+        DrawLine(3, 350, 400)
+        Assert.Equal(KeyColor.ToArgb(), ScreenPixel(375, Row).ToArgb())
+        Assert.NotEqual(KeyColor.ToArgb(), ScreenPixel(450, Row).ToArgb())
+    End Sub
+
+    <Fact>
+    Public Sub CtrlShiftAltClearsEveryStroke()
+        DrawLine(1, 550, 650)
+        Assert.NotEqual(KeyColor.ToArgb(), ScreenPixel(600, Row).ToArgb())
+        Xdotool("keydown ctrl+shift keydown alt keyup alt keyup ctrl+shift")
+        Assert.Equal(KeyColor.ToArgb(), ScreenPixel(600, Row).ToArgb())
+    End Sub
+
+    <Fact>
+    Public Sub MenuShowsAndHidesByKeysMiddleClickAndTray()
+        Xdotool("mousemove 100 700 keydown ctrl+shift key z")
+        Assert.True(OnUi(Function() Forms.frmMenu.Visible))
+        Xdotool("key z keyup ctrl+shift")
+        Assert.False(OnUi(Function() Forms.frmMenu.Visible))
+
+        Xdotool("mousemove 100 700 keydown ctrl+shift click 2 keyup ctrl+shift")
+        Assert.True(OnUi(Function() Forms.frmMenu.Visible))
+        Dim p As Point = OnUi(Function() Forms.frmMenu.Location)
+        Assert.Equal((Screen.PrimaryScreen.Bounds.Width - OnUi(Function() Forms.frmMenu.Width)) \ 2, p.X, 1)
+        OnUi(Sub() Forms.frmMenu.Hide())
+
+        OnUi(Sub() Forms.frmDrawing.OpenMenuToolStripMenuItem.PerformClick())
+        Assert.True(OnUi(Function() Forms.frmMenu.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub PenLockDrawsWithoutKeysUntilCtrlShiftX()
+        Xdotool("mousemove 100 700 keydown ctrl+shift key z keyup ctrl+shift")
+        Click(Function() Forms.frmMenu.picFolder)
+        Click(Function() Forms.frmMenu.chkLock)
+        Assert.True(OnUi(Function() Forms.frmMenu.pnlWarning.Visible))
+        Click(Function() Forms.frmMenu.btnWarnContinue)
+        Assert.True(OnUi(Function() Forms.frmMenu.tmrLock.Enabled))
+        Xdotool("mousemove 700 760")
+        Wait(500)
+        Drag(1, 700, Row, 800, Row)
+        Assert.NotEqual(KeyColor.ToArgb(), ScreenPixel(750, Row).ToArgb())
+
+        Xdotool("keydown ctrl+shift key x keyup ctrl+shift")
+        Assert.False(OnUi(Function() Forms.frmMenu.tmrLock.Enabled))
+        Assert.False(OnUi(Function() Forms.frmDrawing.Drawing))
+        Assert.Equal("Pen lock disabled", OnUi(Function() Forms.frmInfo.lblInfo.Text))
+    End Sub
+End Class
