@@ -33,7 +33,7 @@ if [ "$1" = test ]; then
     sleep 2
   fi
   runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)
-  mono "$runner/xunit.console.exe" "$root/tests/bin/$config/net48/WindowsApplication1.Tests.dll" -noappdomain -parallel none
+  mono "$runner/xunit.console.exe" "$root/tests/bin/$config/net48/WindowsApplication1.Tests.dll" "${@:2}" -noappdomain -parallel none
   exit
 fi
 

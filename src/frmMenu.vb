@@ -74,14 +74,15 @@ Public Class frmMenu
         End If
     End Sub
 
-    Private Sub picCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picCopy.Click
+    ' Also on MouseDown: under Mono the pressed border recreates the picture box, and its Click is lost.
+    Private Sub picCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picCopy.Click, picCopy.MouseDown
         Mode = "Copy"
         lblFileDisp.Text = "Place a check mark next to the display(s) you want to copy."
         HideFileMenu()
         ShowFileDisplayMenu()
     End Sub
 
-    Private Sub picSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picSave.Click
+    Private Sub picSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picSave.Click, picSave.MouseDown
         Mode = "Save"
         lblFileDisp.Text = "Place a check mark next to the display(s) you want to save."
         HideFileMenu()
@@ -90,7 +91,7 @@ Public Class frmMenu
     '' In order to print the screen, you must first take a screenshot.
     '' Then store that screenshot in a variable that can later be used 
     '' by the print form.
-    Private Sub picPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picPrint.Click
+    Private Sub picPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picPrint.Click, picPrint.MouseDown
         Mode = "Print"
         lblFileDisp.Text = "Place a check mark next to the display(s) you want to print."
         HideFileMenu()
