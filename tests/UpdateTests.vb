@@ -1,0 +1,93 @@
+Imports System.IO
+Imports WindowsApplication1.My
+
+<Collection("Program")>
+Public Class UpdateTests
+    Private ReadOnly download As String = Path.Combine(Path.GetTempPath(), "update-download.bin")
+
+    ''' <summary>Points UpdateUrl at an update XML naming this version plus the given step.</summary>
+    Private Function Publish(ByVal minorStep As Integer) As String
+        Dim current As Version = OnUi(Function() MyProject.Application.Info.Version)
+        Dim latest As String = current.Major & "." & (current.Minor + minorStep)
+        File.WriteAllText(download, "download")
+        Dim xml As String = Path.Combine(Path.GetTempPath(), "update-test.xml")
+        File.WriteAllText(xml, "<update><version>" & latest & "</version><download>" & New Uri(download).AbsoluteUri &
+                          "</download><fileforum>http://127.0.0.1/ff</fileforum><alrotra>http://127.0.0.1/at</alrotra></update>")
+        MySettings.Default("UpdateUrl") = xml
+        Return latest
+    End Function
+
+    Private Shared Function MessageBoxOpen() As Boolean
+        Return OnUi(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType().Name = "MessageBoxForm"))
+    End Function
+
+    <Fact>
+    Public Sub UpdaterComparesTheLatestVersionWithTheProgramsOwn()
+        Dim updater As New Updater
+        Dim latest As String = Publish(1)
+        Assert.False(OnUi(Function() updater.HaveLatestVersion()))
+        Assert.Equal(latest, updater.LatestVersion)
+        Assert.Equal(New Uri(download).AbsoluteUri, updater.DownloadLink)
+        Assert.Equal("http://127.0.0.1/ff", updater.FileForumLink)
+        Publish(0)
+        Assert.True(OnUi(Function() New Updater().HaveLatestVersion()))
+        Publish(-1)
+        Assert.True(OnUi(Function() New Updater().HaveLatestVersion()))
+
+        MySettings.Default("UpdateUrl") = "http://127.0.0.1:1/update.xml"
+        updater = New Updater
+        Assert.True(OnUi(Function() updater.HaveLatestVersion()))
+        Assert.NotEqual("", updater.LastError)
+    End Sub
+
+    <Fact>
+    Public Sub AboutEnablesRatingsAndCheckAnswersBothWays()
+        Publish(0)
+        OnUi(Sub() Forms.frmMisc.Show())
+        Wait(1500)
+        Assert.True(OnUi(Function() Forms.frmMisc.btnFileForum.Enabled And Forms.frmMisc.btnAlroTra.Enabled))
+        Assert.Contains(OnUi(Function() MyProject.Application.Info.Version.Major & "."), OnUi(Function() Forms.frmMisc.lblCurVer.Text))
+
+        OnUi(Sub() Forms.frmMisc.btnUpdateCheck.PerformClick())
+        Wait(2000)
+        Assert.True(OnUi(Function() Forms.frmMisc.lblUpToDate.Visible))
+
+        Dim latest As String = Publish(1)
+        OnUi(Sub() Forms.frmMisc.btnUpdateCheck.PerformClick())
+        Wait(2000)
+        Assert.True(MessageBoxOpen())
+        Xdotool("key Escape")
+        Wait(500)
+        Assert.Equal("Latest Version: " & latest, OnUi(Function() Forms.frmMisc.lblLatest.Text))
+        OnUi(Sub() Forms.frmMisc.Close())
+    End Sub
+
+    <Fact>
+    Public Sub AutomaticCheckSlidesInOnlyForANewerVersion()
+        Publish(0)
+        OnUi(Sub() Forms.frmAutoUpdate.Show())
+        Wait(2000)
+        Assert.False(OnUi(Function() Application.OpenForms.OfType(Of frmAutoUpdate).Any()))
+        Publish(1)
+        OnUi(Sub() Forms.frmAutoUpdate.Show())
+        Wait(2000)
+        Assert.True(OnUi(Function() Forms.frmAutoUpdate.tmrSlide.Enabled Or Forms.frmAutoUpdate.tmrWait.Enabled))
+        OnUi(Sub() Forms.frmAutoUpdate.Close())
+    End Sub
+
+    <Fact>
+    Public Sub DownloadLandsInTheTempFolderThenOffersToStartIt()
+        Dim latest As String = Publish(1)
+        Dim target As String = Path.Combine(Path.GetTempPath(), "SketchIt_" & latest.Replace(".", "_") & ".exe")
+        File.Delete(target)
+        OnUi(Sub()
+                 Forms.frmDownloadProgress.Show()
+                 Forms.frmDownloadProgress.DownloadUpdate(New Uri(download).AbsoluteUri, latest)
+             End Sub)
+        Wait(2000)
+        Assert.Equal("download", File.ReadAllText(target))
+        Assert.True(MessageBoxOpen())
+        Xdotool("key Escape")
+        Wait(500)
+    End Sub
+End Class
