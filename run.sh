@@ -24,6 +24,8 @@ export MONO_CONFIG=$root/stubs/win32/mono.config
 export MONO_IOMAP=all
 
 if [ "$1" = test ]; then
+  # Settings of a run of their own, so that no earlier run's choices reach the tests.
+  export XDG_DATA_HOME=$(mktemp -d)
   dotnet build "$root/tests/WindowsApplication1.Tests.vbproj" -c $config -nologo -v q
   if [ -z "$DISPLAY" ]; then
     Xvfb :97 -screen 0 1280x800x24 >/dev/null 2>&1 &

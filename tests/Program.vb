@@ -37,6 +37,12 @@ Friend Module Program
              End Function)
     End Sub
 
+    ''' <summary>Starts code on the program's thread without waiting, for code that opens a modal box.</summary>
+    Public Sub Post(ByVal code As Action)
+        OnUi(Function() True)
+        mainForm.BeginInvoke(code)
+    End Sub
+
     ''' <summary>The program's default form instances (My.Forms); use them inside OnUi only.</summary>
     Public ReadOnly Property Forms As MyProject.MyForms
         Get

@@ -7,7 +7,7 @@ Public Class StartTests
             .Width = Forms.frmDrawing.Width,
             .Size = Forms.frmMenu.TrackBar.Value,
             .Color = Forms.frmMenu.picColor.BackColor,
-            .Welcome = Application.OpenForms.OfType(Of frmWelcome).Any(Function(f) f.Visible),
+            .Welcome = Application.OpenForms.OfType(Of frmWelcome).Any(),
             .Tray = Forms.frmDrawing.SketchIcon.Visible})
         Assert.True(started.Overlay)
         Assert.Equal(Screen.PrimaryScreen.Bounds.Width, started.Width)

@@ -1,0 +1,121 @@
+Imports WindowsApplication1.My
+
+<Collection("Program")>
+Public Class MenuTests
+    Public Sub New()
+        OnUi(Sub()
+                 For Each welcome As frmWelcome In Application.OpenForms.OfType(Of frmWelcome).ToList()
+                     welcome.Hide()
+                 Next
+                 Forms.frmMenu.Show()
+                 Forms.frmMenu.HideMenuItems()
+             End Sub)
+        Wait(300)
+    End Sub
+
+    <Fact>
+    Public Sub PenColourOkSetsPenSampleAndSettingCancelKeepsThem()
+        Click(Function() Forms.frmMenu.picPen)
+        OnUi(Sub() Forms.frmMenu.ColorDialog.Color = Color.Red)
+        Click(Function() Forms.frmMenu.picColor)
+        Xdotool("key Return")
+        Wait(500)
+        Assert.Equal(Color.Red.ToArgb(), OnUi(Function() Forms.frmDrawing.Pencil.Color.ToArgb()))
+        Assert.Equal(Color.Red.ToArgb(), OnUi(Function() Forms.frmMenu.picColor.BackColor.ToArgb()))
+        Assert.Equal(Color.Red.ToArgb(), MySettings.Default.LineColor.ToArgb())
+
+        OnUi(Sub() Forms.frmMenu.ColorDialog.Color = Color.Blue)
+        Click(Function() Forms.frmMenu.picColor)
+        Xdotool("key Escape")
+        Wait(500)
+        Assert.Equal(Color.Red.ToArgb(), OnUi(Function() Forms.frmDrawing.Pencil.Color.ToArgb()))
+        Assert.False(OnUi(Function() Forms.frmMenu.Override))
+    End Sub
+
+    <Fact>
+    Public Sub PenSizeSetsPenEraserAndSetting()
+        Click(Function() Forms.frmMenu.picPen)
+        Dim before As Integer = OnUi(Function() Forms.frmMenu.TrackBar.Value)
+        Click(Function() Forms.frmMenu.TrackBar)
+        Dim size As Integer = OnUi(Function() Forms.frmMenu.TrackBar.Value)
+        Assert.NotEqual(before, size)
+        Assert.Equal(size, OnUi(Function() CInt(Forms.frmDrawing.Pencil.Width)))
+        Assert.Equal(size * 2, OnUi(Function() CInt(Forms.frmDrawing.Eraser.Width)))
+        Assert.Equal(size, MySettings.Default.LineSize)
+    End Sub
+
+    <Fact>
+    Public Sub WithOneScreenDisplayOneStaysTickedOnThePrimaryScreen()
+        Click(Function() Forms.frmMenu.picMonitor)
+        Assert.False(OnUi(Function() Forms.frmMenu.chkDisplay2.Enabled))
+        Click(Function() Forms.frmMenu.chkDisplay1)
+        Assert.True(OnUi(Function() Forms.frmMenu.chkDisplay1.Checked))
+        Assert.Equal(Screen.PrimaryScreen.Bounds, OnUi(Function() Forms.frmDrawing.Bounds))
+        Assert.True(MySettings.Default.Display1)
+        Assert.False(MySettings.Default.Display2)
+    End Sub
+
+    <Fact>
+    Public Sub HelpOpensTheOfflinePageAndClosingResetsOverride()
+        Click(Function() Forms.frmMenu.picHelp)
+        Click(Function() Forms.frmMenu.picShowHelp)
+        Wait(1000)
+        ' Mono's WebBrowser has no engine and keeps no Url, so the page that frmHelp_Load names is
+        ' looked for beside the program.
+        Assert.True(OnUi(Function() Forms.frmHelp.Visible))
+        Assert.True(IO.File.Exists(IO.Path.GetDirectoryName(GetType(frmHelp).Assembly.Location) & "/Help/SketchHelp.htm"))
+        OnUi(Sub() Forms.frmHelp.Close())
+        Assert.False(OnUi(Function() Forms.frmMenu.Override))
+    End Sub
+
+    <Fact>
+    Public Sub AboutOpensOnItsTabFromTheTray()
+        OnUi(Sub() Forms.frmDrawing.MenuItemAbout.PerformClick())
+        Wait(300)
+        Assert.True(OnUi(Function() Forms.frmMisc.Visible AndAlso Forms.frmMisc.Tabs.SelectedTab Is Forms.frmMisc.tabAbout))
+        OnUi(Sub() Forms.frmMisc.Close())
+    End Sub
+
+    <Fact>
+    Public Sub WelcomeShowsOnePanelAtATimeAndSetsShowWelcome()
+        Dim welcome As frmWelcome = OnUi(Function()
+                                              Dim f As New frmWelcome
+                                              f.Show()
+                                              Return f
+                                          End Function)
+        Wait(300)
+        Dim visible = Function() OnUi(Function() welcome.pnlWelcome.Visible & "," & welcome.pnlControls.Visible & "," & welcome.pnlMenu.Visible)
+        Click(Function() welcome.btnControls)
+        Assert.Equal("False,True,False", visible())
+        Click(Function() welcome.btnMenu)
+        Assert.Equal("False,False,True", visible())
+        Click(Function() welcome.btnWelcome)
+        Assert.Equal("True,False,False", visible())
+        Dim shown As Boolean = OnUi(Function() welcome.chkShow.Checked)
+        Click(Function() welcome.chkShow)
+        Assert.Equal(Not shown, MySettings.Default.ShowWelcome)
+        Click(Function() welcome.chkShow)
+        OnUi(Sub() welcome.Close())
+    End Sub
+
+    <Fact>
+    Public Sub ToastFadesInWaitsAndFadesOut()
+        OnUi(Sub() Forms.frmMenu.ShowInfo("Toast"))
+        Wait(1500)
+        Assert.True(OnUi(Function() Forms.frmInfo.Visible AndAlso Forms.frmInfo.Opacity >= 0.75))
+        Assert.Equal("in", OnUi(Function() Forms.frmInfo.Fade))
+        Wait(4500)
+        Assert.Equal("out", OnUi(Function() Forms.frmInfo.Fade))
+        Assert.True(OnUi(Function() Forms.frmInfo.Opacity < 0.75))
+    End Sub
+
+    <Fact>
+    Public Sub TrayExitAsksFirst()
+        Post(Sub() Forms.frmDrawing.MenuItemExit.PerformClick())
+        Wait(1000)
+        Assert.True(OnUi(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType().Name = "MessageBoxForm")))
+        Xdotool("key Escape")
+        Wait(500)
+        Assert.True(OnUi(Function() Forms.frmDrawing.Visible))
+    End Sub
+End Class
