@@ -45,6 +45,17 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub SettingsComeBackAfterSaving()
+        Dim color As Integer = MySettings.Default.LineColor.ToArgb()
+        MySettings.Default.LineSize = 7
+        MySettings.Default.Save()
+        MySettings.Default.Reload()
+        Assert.Equal(7, MySettings.Default.LineSize)
+        Assert.Equal(color, MySettings.Default.LineColor.ToArgb())
+        Assert.True(MySettings.Default.Display1)
+    End Sub
+
+    <Fact>
     Public Sub WithOneScreenDisplayOneStaysTickedOnThePrimaryScreen()
         Click(Function() Forms.frmMenu.picMonitor)
         Assert.False(OnUi(Function() Forms.frmMenu.chkDisplay2.Enabled))
