@@ -106,7 +106,13 @@ Public Class MenuTests
         Click(Function() welcome.chkShow)
         Assert.Equal(Not shown, MySettings.Default.ShowWelcome)
         Click(Function() welcome.chkShow)
-        OnUi(Sub() welcome.Close())
+        OnUi(Sub() Forms.frmMenu.Hide())
+        Click(Function() welcome.btnMenu)
+        Click(Function() welcome.btnHelp)
+        Wait(1000)
+        Assert.False(OnUi(Function() welcome.Visible))
+        Assert.True(OnUi(Function() Forms.frmHelp.Visible))
+        OnUi(Sub() Forms.frmHelp.Close())
     End Sub
 
     <Fact>
