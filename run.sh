@@ -23,6 +23,15 @@ export MONO_CONFIG=$root/stubs/win32/mono.config
 } > "$MONO_CONFIG"
 export MONO_IOMAP=all
 
+# The printer stand-in: CUPS with a cups-pdf queue "PDF", which prints to PDF files in ~/PDF.
+if command -v cupsd >/dev/null && [ -d /usr/share/ppd/cups-pdf ]; then
+  pgrep -x cupsd >/dev/null || cupsd
+  for i in 1 2 3 4 5; do lpstat -r >/dev/null 2>&1 && break; sleep 1; done
+  if ! lpstat -p PDF >/dev/null 2>&1; then
+    lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null && lpadmin -d PDF
+  fi
+fi
+
 if [ "$1" = test ]; then
   # Settings of a run of their own, so that no earlier run's choices reach the tests.
   export XDG_DATA_HOME=$(mktemp -d)

@@ -60,4 +60,41 @@ Public Class CaptureTests
             Assert.Equal("Picture saved to: " & file, OnUi(Function() Forms.frmInfo.lblInfo.Text))
         Next
     End Sub
+    <Fact>
+    Public Sub PrintShowsTheCaptureAndPrintsItOnThePage()
+        Dim printed As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "PDF")
+        Dim before As Integer = If(Directory.Exists(printed), Directory.GetFiles(printed).Length, 0)
+        StartCapture(Function() Forms.frmMenu.picPrint)
+        Click(Function() Forms.frmMenu.btnFileContinue)
+        Wait(1000)
+        Assert.True(OnUi(Function() Forms.frmPrint.Visible))
+        Assert.Equal(Screen.PrimaryScreen.Bounds.Size, OnUi(Function() Forms.frmPrint.picPreview.Image.Size))
+
+        Click(Function() Forms.frmPrint.btnPrint)
+        Wait(1500)
+        Xdotool("key Return")
+        For waited As Integer = 0 To 30
+            If Directory.Exists(printed) AndAlso Directory.GetFiles(printed).Length > before Then Exit For
+            Wait(1000)
+        Next
+        Assert.True(Directory.GetFiles(printed).Length > before)
+        Assert.False(OnUi(Function() Forms.frmPrint.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub PrintFormPageSetupAndCancelResetOverride()
+        OnUi(Sub()
+                 Forms.frmPrint.picPreview.Image = New Bitmap(10, 10)
+                 Forms.frmPrint.Show()
+             End Sub)
+        Wait(500)
+        Assert.True(OnUi(Function() Forms.frmMenu.Override))
+        Post(Sub() Forms.frmPrint.PageSetup.PerformClick())
+        Wait(1500)
+        Assert.True(OnUi(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Modal)))
+        Xdotool("key Escape")
+        Wait(500)
+        Click(Function() Forms.frmPrint.btnCancel)
+        Assert.False(OnUi(Function() Forms.frmPrint.Visible Or Forms.frmMenu.Override))
+    End Sub
 End Class

@@ -47,10 +47,12 @@ Public Class MenuTests
     <Fact>
     Public Sub SettingsComeBackAfterSaving()
         Dim color As Integer = MySettings.Default.LineColor.ToArgb()
-        MySettings.Default.LineSize = 7
+        Dim size As Integer = MySettings.Default.LineSize
+        MySettings.Default.LineSize = size Mod 25 + 1
         MySettings.Default.Save()
         MySettings.Default.Reload()
-        Assert.Equal(7, MySettings.Default.LineSize)
+        Assert.Equal(size Mod 25 + 1, MySettings.Default.LineSize)
+        MySettings.Default.LineSize = size
         Assert.Equal(color, MySettings.Default.LineColor.ToArgb())
         Assert.True(MySettings.Default.Display1)
     End Sub
