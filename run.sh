@@ -33,19 +33,24 @@ if command -v cupsd >/dev/null && [ -d /usr/share/ppd/cups-pdf ]; then
 fi
 
 if [ "$1" = test ]; then
-  # Settings of a run of their own, so that no earlier run's choices reach the tests.
-  export XDG_DATA_HOME=$(mktemp -d)
   dotnet build "$root/tests/WindowsApplication1.Tests.vbproj" -c $config -nologo -v q
+  runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)
+  tests=$root/tests/bin/$config/net48/WindowsApplication1.Tests.dll
+  # The tests marked Screens=2 run on a virtual display with two screens, the rest on one screen.
+  Xvfb :98 +xinerama -screen 0 1280x800x24 -screen 1 1024x768x24 >/dev/null 2>&1 &
+  xvfbs=$!
   if [ -z "$DISPLAY" ]; then
     Xvfb :97 -screen 0 1280x800x24 >/dev/null 2>&1 &
-    xvfb=$!
-    trap 'kill $xvfb' EXIT
+    xvfbs="$xvfbs $!"
     export DISPLAY=:97
-    sleep 2
   fi
-  runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)
-  mono "$runner/xunit.console.exe" "$root/tests/bin/$config/net48/WindowsApplication1.Tests.dll" "${@:2}" -noappdomain -parallel none
-  exit
+  trap 'kill $xvfbs' EXIT
+  sleep 2
+  status=0
+  # Settings of a run of their own, so that no earlier run's choices reach the tests.
+  XDG_DATA_HOME=$(mktemp -d) mono "$runner/xunit.console.exe" "$tests" "${@:2}" -notrait Screens=2 -noappdomain -parallel none || status=1
+  XDG_DATA_HOME=$(mktemp -d) DISPLAY=:98 mono "$runner/xunit.console.exe" "$tests" "${@:2}" -trait Screens=2 -noappdomain -parallel none || status=1
+  exit $status
 fi
 
 dotnet build "$root/src/WindowsApplication1.vbproj" -c $config -nologo -v q
