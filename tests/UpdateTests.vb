@@ -62,6 +62,41 @@ Public Class UpdateTests
         OnUi(Sub() Forms.frmMisc.Close())
     End Sub
 
+    Private Shared Sub CloseMessageBoxes()
+        For i As Integer = 1 To 3
+            If Not MessageBoxOpen() Then Exit For
+            Xdotool("key Escape")
+            Wait(500)
+        Next
+        Assert.False(MessageBoxOpen())
+    End Sub
+
+    <Fact>
+    Public Sub TrayCheckAnswersInItsMenuTextAndShowsAReadError()
+        Dim text = Function() OnUi(Function() Forms.frmDrawing.MenuItemUpdate.Text)
+        Publish(0)
+        OnUi(Sub() Forms.frmDrawing.MenuItemUpdate.PerformClick())
+        Wait(1000)
+        Assert.Equal("No updates available", text())
+        Wait(2000)
+        Assert.Equal("Check for Updates", text())
+
+        MySettings.Default("UpdateUrl") = "http://127.0.0.1:1/update.xml"
+        OnUi(Sub() Forms.frmDrawing.MenuItemUpdate.PerformClick())
+        Wait(1500)
+        Assert.True(MessageBoxOpen())
+        CloseMessageBoxes()
+        Wait(2000)
+
+        Publish(1)
+        OnUi(Sub() Forms.frmDrawing.MenuItemUpdate.PerformClick())
+        Wait(1500)
+        Assert.True(MessageBoxOpen())
+        CloseMessageBoxes()
+        Assert.Equal("Update Available", text())
+        OnUi(Sub() Forms.frmDrawing.MenuItemUpdate.Text = "Check for Updates")
+    End Sub
+
     <Fact>
     Public Sub AutomaticCheckSlidesInOnlyForANewerVersion()
         Publish(0)
