@@ -547,6 +547,7 @@ Public Class frmMenu
         HideMenuItems()
         Me.Hide()
         frmMisc.Show()
+        frmMisc.Tabs.SelectedTab = frmMisc.tabAbout
     End Sub
     Private Sub picCloseClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picCloseClose.Click
         HideMenuItems()

@@ -82,9 +82,14 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub AboutOpensOnItsTabFromTheTray()
+    Public Sub AboutOpensOnItsTabFromTheTrayAndTheMenu()
         OnUi(Sub() Forms.frmDrawing.MenuItemAbout.PerformClick())
         Wait(300)
+        Assert.True(OnUi(Function() Forms.frmMisc.Visible AndAlso Forms.frmMisc.Tabs.SelectedTab Is Forms.frmMisc.tabAbout))
+        OnUi(Sub() Forms.frmMisc.Close())
+
+        Click(Function() Forms.frmMenu.picHelp)
+        Click(Function() Forms.frmMenu.picAbout)
         Assert.True(OnUi(Function() Forms.frmMisc.Visible AndAlso Forms.frmMisc.Tabs.SelectedTab Is Forms.frmMisc.tabAbout))
         OnUi(Sub() Forms.frmMisc.Close())
     End Sub
