@@ -69,6 +69,34 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub CheckResFollowsAChangeInTheNumberOfScreens()
+        ' Xvfb cannot add or remove a screen while it runs, so the menu's list of screens is
+        ' changed instead, and the 5-second check is run at once.
+        Dim displays = Function() OnUi(Function() CType(GetType(frmMenu).GetField("Displays", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Forms.frmMenu), List(Of Screen)))
+        Dim check = Sub() GetType(frmMenu).GetMethod("CheckRes_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.frmMenu, New Object() {Nothing, EventArgs.Empty})
+
+        MySettings.Default.Display2 = True
+        OnUi(Sub()
+                 displays().Add(Screen.PrimaryScreen)
+                 check()
+             End Sub)
+        Assert.Single(displays())
+        Assert.False(MySettings.Default.Display2)
+        Assert.Equal(Screen.PrimaryScreen.Bounds, OnUi(Function() Forms.frmDrawing.Bounds))
+
+        Post(Sub()
+                 displays().Clear()
+                 check()
+             End Sub)
+        Wait(1000)
+        Assert.True(OnUi(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType().Name = "MessageBoxForm")))
+        Xdotool("key Escape")
+        Wait(500)
+        Assert.Single(displays())
+        Assert.False(MySettings.Default.Display2)
+    End Sub
+
+    <Fact>
     Public Sub HelpOpensTheOfflinePageAndClosingResetsOverride()
         Click(Function() Forms.frmMenu.picHelp)
         Click(Function() Forms.frmMenu.picShowHelp)
