@@ -33,7 +33,7 @@ Public Class CaptureTests
         ' Mono's clipboard does not give its own image back, so the capture it was handed is read
         ' from the menu.
         Assert.True(OnUi(Function() Clipboard.ContainsImage()))
-        AssertIsScreen(OnUi(Function() CType(GetType(frmMenu).GetField("oBackground", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Forms.frmMenu), Bitmap)))
+        AssertIsScreen(OnUi(Function() MenuField(Of Bitmap)("oBackground")))
         Assert.Equal("Screenshot sent to clipboard.", OnUi(Function() Forms.frmInfo.lblInfo.Text))
     End Sub
 

@@ -72,8 +72,8 @@ Public Class MenuTests
     Public Sub CheckResFollowsAChangeInTheNumberOfScreens()
         ' Xvfb cannot add or remove a screen while it runs, so the menu's list of screens is
         ' changed instead, and the 5-second check is run at once.
-        Dim displays = Function() OnUi(Function() CType(GetType(frmMenu).GetField("Displays", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Forms.frmMenu), List(Of Screen)))
-        Dim check = Sub() GetType(frmMenu).GetMethod("CheckRes_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.frmMenu, New Object() {Nothing, EventArgs.Empty})
+        Dim displays = Function() OnUi(Function() MenuField(Of List(Of Screen))("Displays"))
+        Dim check = Sub() CallMenu("CheckRes_Tick", Nothing, EventArgs.Empty)
 
         MySettings.Default.Display2 = True
         OnUi(Sub()
@@ -89,7 +89,7 @@ Public Class MenuTests
                  check()
              End Sub)
         Wait(1000)
-        Assert.True(OnUi(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType().Name = "MessageBoxForm")))
+        Assert.True(MessageBoxOpen())
         Xdotool("key Escape")
         Wait(500)
         Assert.Single(displays())
@@ -165,7 +165,7 @@ Public Class MenuTests
     Public Sub TrayExitAsksFirst()
         Post(Sub() Forms.frmDrawing.MenuItemExit.PerformClick())
         Wait(1000)
-        Assert.True(OnUi(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType().Name = "MessageBoxForm")))
+        Assert.True(MessageBoxOpen())
         Xdotool("key Escape")
         Wait(500)
         Assert.True(OnUi(Function() Forms.frmDrawing.Visible))

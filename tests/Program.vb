@@ -64,9 +64,20 @@ Friend Module Program
         Thread.Sleep(150)
     End Sub
 
-    Public Function OpenForm(Of T As Form)() As T
-        Return OnUi(Function() Application.OpenForms.OfType(Of T).FirstOrDefault(Function(f) f.Visible))
+    ''' <summary>Whether a MsgBox is open (Mono's MessageBoxForm).</summary>
+    Public Function MessageBoxOpen() As Boolean
+        Return OnUi(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType().Name = "MessageBoxForm"))
     End Function
+
+    ''' <summary>A private field of the menu, such as the capture it last took; use inside OnUi only.</summary>
+    Public Function MenuField(Of T)(ByVal name As String) As T
+        Return CType(GetType(frmMenu).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Forms.frmMenu), T)
+    End Function
+
+    ''' <summary>Calls a private method of the menu; use inside OnUi only.</summary>
+    Public Sub CallMenu(ByVal name As String, ByVal ParamArray arguments() As Object)
+        GetType(frmMenu).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.frmMenu, arguments)
+    End Sub
 End Module
 
 Friend Module Input

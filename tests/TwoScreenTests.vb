@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports WindowsApplication1.My
 
 ''' <summary>
@@ -40,8 +39,8 @@ Public Class TwoScreenTests
     <Fact>
     Public Sub CaptureTakesTheChosenDisplays()
         Dim capture = Function(first As Boolean, second As Boolean) OnUi(Function()
-            GetType(frmMenu).GetMethod("CaptureScreen", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Forms.frmMenu, New Object() {first, second})
-            Return CType(GetType(frmMenu).GetField("oBackground", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Forms.frmMenu), Bitmap).Size
+            CallMenu("CaptureScreen", first, second)
+            Return MenuField(Of Bitmap)("oBackground").Size
         End Function)
         Assert.Equal(New Size(1280, 800), capture(True, False))
         Assert.Equal(New Size(1024, 768), capture(False, True))

@@ -17,10 +17,6 @@ Public Class UpdateTests
         Return latest
     End Function
 
-    Private Shared Function MessageBoxOpen() As Boolean
-        Return OnUi(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType().Name = "MessageBoxForm"))
-    End Function
-
     <Fact>
     Public Sub UpdaterComparesTheLatestVersionWithTheProgramsOwn()
         Dim updater As New Updater
