@@ -54,8 +54,8 @@ Public Class CaptureTests
             Using saved As New Bitmap(file)
                 Assert.Equal(formats(index - 1).Guid, saved.RawFormat.Guid)
                 Assert.Equal(Screen.PrimaryScreen.Bounds.Size, saved.Size)
-                ' The overlay's corner, in the formats that keep colours exactly.
-                If index <> 2 And index <> 3 Then Assert.Equal(KeyColor.ToArgb(), saved.GetPixel(10, 10).ToArgb())
+                ' The stroke and the overlay, in the formats that keep colours exactly.
+                If index <> 2 And index <> 3 Then AssertIsScreen(saved)
             End Using
             Assert.Equal("Picture saved to: " & file, OnUi(Function() Forms.frmInfo.lblInfo.Text))
         Next
