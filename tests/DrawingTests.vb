@@ -34,9 +34,18 @@ Public Class DrawingTests
     End Sub
 
     <Fact>
-    Public Sub RightDragErasesWhatItCrosses()
+    Public Sub RightDragErasesWhatItCrossesWithEraserCursor()
         DrawLine(1, 300, 500)
-        DrawLine(3, 350, 400)
+        Xdotool(String.Format("mousemove 350 {0} keydown ctrl+shift", Row))
+        Wait(300)
+        Xdotool("mousedown 3")
+        For x As Integer = 360 To 400 Step 10
+            Xdotool(String.Format("mousemove {0} {1}", x, Row))
+        Next
+        Wait(300)
+        Dim cursor As Boolean = OnUi(Function() Forms.frmDrawing.Cursor Is Forms.frmDrawing.EraserCursor)
+        Xdotool("mouseup 3 keyup ctrl+shift")
+        Assert.True(cursor)
         Assert.Equal(KeyColor.ToArgb(), ScreenPixel(375, Row).ToArgb())
         Assert.NotEqual(KeyColor.ToArgb(), ScreenPixel(450, Row).ToArgb())
     End Sub
