@@ -23,6 +23,8 @@ Public Class MenuTests
         Assert.Equal(Color.Red.ToArgb(), OnUi(Function() Forms.frmDrawing.Pencil.Color.ToArgb()))
         Assert.Equal(Color.Red.ToArgb(), OnUi(Function() Forms.frmMenu.picColor.BackColor.ToArgb()))
         Assert.Equal(Color.Red.ToArgb(), MySettings.Default.LineColor.ToArgb())
+        Dim sample As Point = OnUi(Function() Forms.frmMenu.picPreview.PointToScreen(New Point(Forms.frmMenu.picPreview.Width \ 2, Forms.frmMenu.picPreview.Height \ 2)))
+        Assert.Equal(Color.Red.ToArgb(), ScreenPixel(sample.X, sample.Y).ToArgb())
 
         OnUi(Sub() Forms.frmMenu.ColorDialog.Color = Color.Blue)
         Click(Function() Forms.frmMenu.picColor)

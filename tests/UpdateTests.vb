@@ -121,4 +121,21 @@ Public Class UpdateTests
         Xdotool("key Escape")
         Wait(500)
     End Sub
+    <Fact>
+    Public Sub CancelStopsTheDownloadWithoutOffer()
+        ' A server on this machine that takes the request and never answers.
+        Dim silent As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        silent.Start()
+        Dim port As Integer = CType(silent.LocalEndpoint, Net.IPEndPoint).Port
+        OnUi(Sub()
+                 Forms.frmDownloadProgress.Show()
+                 Forms.frmDownloadProgress.DownloadUpdate("http://127.0.0.1:" & port & "/setup.exe", "9.9")
+             End Sub)
+        Wait(500)
+        Click(Function() Forms.frmDownloadProgress.btnCancel)
+        Wait(1000)
+        Assert.False(OnUi(Function() Application.OpenForms.OfType(Of frmDownloadProgress).Any()))
+        Assert.False(MessageBoxOpen())
+        silent.Stop()
+    End Sub
 End Class
