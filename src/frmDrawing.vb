@@ -114,7 +114,8 @@ Public Class frmDrawing
         frmMenu.picColor.BackColor = My.Settings.LineColor
         Pencil.Width = My.Settings.LineSize
         frmMenu.TrackBar.Value = My.Settings.LineSize
-        ' The eraser is twice the line width, as the size slider sets it. For example, a size of 5 gives 10.
+        ' The eraser is twice the line width, as the size slider sets it. For example, a size of 5
+        ' gives 10.
         Eraser.Width = My.Settings.LineSize * 2
         frmMenu.chkDisplay1.Checked = My.Settings.Display1
         frmMenu.chkDisplay2.Checked = My.Settings.Display2
