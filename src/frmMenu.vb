@@ -58,9 +58,10 @@ Public Class frmMenu
 
     Private Sub btnFileContinue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFileContinue.Click
         ' The menu is hidden before capturing. Otherwise this TopMost form would appear in the
-        ' screenshot.
+        ' screenshot. DoEvents lets the hide happen and the windows below repaint first.
         HideMenuItems()
         Me.Hide()
+        Application.DoEvents()
         ' Mode is set by picCopy, picSave or picPrint. If none of them ran, nothing is captured.
         If Mode = "Copy" Then
             ' Copy Screen

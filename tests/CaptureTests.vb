@@ -4,9 +4,11 @@ Imports System.IO
 <Collection("Program")>
 Public Class CaptureTests
     Private Const Row As Integer = 740
+    Private Shared ReadOnly MenuColour As Color = Color.FromArgb(10, 10, 10)
 
-    ''' <summary>Draws a stroke to find in the capture, then opens the menu's display choice.</summary>
-    Private Sub StartCapture(ByVal modeButton As Func(Of Control))
+    ''' <summary>Draws a stroke to find in the capture, then opens the menu's display choice.
+    ''' Returns a point where the menu shows its own colour, which the capture must not show.</summary>
+    Private Function StartCapture(ByVal modeButton As Func(Of Control)) As Point
         Xdotool("keydown ctrl+shift keydown alt keyup alt keyup ctrl+shift")
         Xdotool(String.Format("mousemove 900 {0} keydown ctrl+shift", Row))
         Wait(300)
@@ -17,23 +19,28 @@ Public Class CaptureTests
         Click(Function() Forms.frmMenu.picFolder)
         Click(modeButton)
         Assert.True(OnUi(Function() Forms.frmMenu.chkFileDisp1.Checked))
-    End Sub
+        Dim menu As Rectangle = OnUi(Function() Forms.frmMenu.Bounds)
+        Dim onMenu As New Point(menu.X + 20, menu.Y + menu.Height \ 2)
+        Assert.Equal(MenuColour.ToArgb(), ScreenPixel(onMenu.X, onMenu.Y).ToArgb())
+        Return onMenu
+    End Function
 
-    Private Shared Sub AssertIsScreen(ByVal capture As Bitmap)
+    Private Shared Sub AssertIsScreen(ByVal capture As Bitmap, ByVal onMenu As Point)
         Assert.Equal(Screen.PrimaryScreen.Bounds.Size, capture.Size)
         Assert.Equal(OnUi(Function() Forms.frmDrawing.Pencil.Color).ToArgb(), capture.GetPixel(950, Row).ToArgb())
         Assert.Equal(KeyColor.ToArgb(), capture.GetPixel(950, Row - 20).ToArgb())
+        Assert.NotEqual(MenuColour.ToArgb(), capture.GetPixel(onMenu.X, onMenu.Y).ToArgb())
     End Sub
 
     <Fact>
     Public Sub CopyScreenPutsTheCaptureOnTheClipboard()
-        StartCapture(Function() Forms.frmMenu.picCopy)
+        Dim onMenu As Point = StartCapture(Function() Forms.frmMenu.picCopy)
         Click(Function() Forms.frmMenu.btnFileContinue)
         Wait(500)
         ' Mono's clipboard does not give its own image back, so the capture it was handed is read
         ' from the menu.
         Assert.True(OnUi(Function() Clipboard.ContainsImage()))
-        AssertIsScreen(OnUi(Function() MenuField(Of Bitmap)("oBackground")))
+        AssertIsScreen(OnUi(Function() MenuField(Of Bitmap)("oBackground")), onMenu)
         Assert.Equal("Screenshot sent to clipboard.", OnUi(Function() Forms.frmInfo.lblInfo.Text))
     End Sub
 
@@ -42,7 +49,7 @@ Public Class CaptureTests
         Dim formats() As ImageFormat = {ImageFormat.Bmp, ImageFormat.Gif, ImageFormat.Jpeg, ImageFormat.Png, ImageFormat.Tiff}
         For index As Integer = 1 To formats.Length
             Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".img")
-            StartCapture(Function() Forms.frmMenu.picSave)
+            Dim onMenu As Point = StartCapture(Function() Forms.frmMenu.picSave)
             OnUi(Sub()
                      Forms.frmMenu.SaveFileDialog.FileName = file
                      Forms.frmMenu.SaveFileDialog.FilterIndex = index
@@ -55,7 +62,7 @@ Public Class CaptureTests
                 Assert.Equal(formats(index - 1).Guid, saved.RawFormat.Guid)
                 Assert.Equal(Screen.PrimaryScreen.Bounds.Size, saved.Size)
                 ' The stroke and the overlay, in the formats that keep colours exactly.
-                If index <> 2 And index <> 3 Then AssertIsScreen(saved)
+                If index <> 2 And index <> 3 Then AssertIsScreen(saved, onMenu)
             End Using
             Assert.Equal("Picture saved to: " & file, OnUi(Function() Forms.frmInfo.lblInfo.Text))
         Next
@@ -64,11 +71,11 @@ Public Class CaptureTests
     Public Sub PrintShowsTheCaptureAndPrintsItOnThePage()
         Dim printed As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "PDF")
         Dim before As Integer = If(Directory.Exists(printed), Directory.GetFiles(printed).Length, 0)
-        StartCapture(Function() Forms.frmMenu.picPrint)
+        Dim onMenu As Point = StartCapture(Function() Forms.frmMenu.picPrint)
         Click(Function() Forms.frmMenu.btnFileContinue)
         Wait(1000)
         Assert.True(OnUi(Function() Forms.frmPrint.Visible))
-        Assert.Equal(Screen.PrimaryScreen.Bounds.Size, OnUi(Function() Forms.frmPrint.picPreview.Image.Size))
+        AssertIsScreen(OnUi(Function() New Bitmap(Forms.frmPrint.picPreview.Image)), onMenu)
 
         Click(Function() Forms.frmPrint.btnPrint)
         Wait(1500)
