@@ -47,6 +47,20 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub MenuIconsShowAndChangeShadeUnderThePointer()
+        For Each icon As Func(Of Control) In New Func(Of Control)() {Function() Forms.frmMenu.picPen, Function() Forms.frmMenu.picMonitor,
+                                                                    Function() Forms.frmMenu.picFolder, Function() Forms.frmMenu.picHelp, Function() Forms.frmMenu.picClose}
+            Dim centre As Point = OnUi(Function() icon().PointToScreen(New Point(icon().Width \ 2, icon().Height \ 2)))
+            Xdotool("mousemove 0 0")
+            Dim shown As Integer = ScreenPixel(centre.X, centre.Y).ToArgb()
+            Assert.NotEqual(OnUi(Function() Forms.frmMenu.BackColor.ToArgb()), shown)
+            Xdotool(String.Format("mousemove {0} {1}", centre.X, centre.Y))
+            Assert.NotEqual(shown, ScreenPixel(centre.X, centre.Y).ToArgb())
+        Next
+        Xdotool("mousemove 0 0")
+    End Sub
+
+    <Fact>
     Public Sub SettingsComeBackAfterSaving()
         Dim color As Integer = MySettings.Default.LineColor.ToArgb()
         Dim size As Integer = MySettings.Default.LineSize
