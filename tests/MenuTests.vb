@@ -3,14 +3,7 @@ Imports WindowsApplication1.My
 <Collection("Program")>
 Public Class MenuTests
     Public Sub New()
-        OnUi(Sub()
-                 For Each welcome As frmWelcome In Application.OpenForms.OfType(Of frmWelcome).ToList()
-                     welcome.Hide()
-                 Next
-                 Forms.frmMenu.Show()
-                 Forms.frmMenu.HideMenuItems()
-             End Sub)
-        Wait(300)
+        ShowMenu()
     End Sub
 
     <Fact>

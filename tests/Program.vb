@@ -56,6 +56,18 @@ Friend Module Program
         OnUi(Sub() Application.DoEvents())
     End Sub
 
+    ''' <summary>Hides the welcome screen and shows the menu with none of its panels open.</summary>
+    Public Sub ShowMenu()
+        OnUi(Sub()
+                 For Each welcome As frmWelcome In Application.OpenForms.OfType(Of frmWelcome).ToList()
+                     welcome.Hide()
+                 Next
+                 Forms.frmMenu.Show()
+                 Forms.frmMenu.HideMenuItems()
+             End Sub)
+        Wait(300)
+    End Sub
+
     ''' <summary>Drives the pointer and keyboard as a user does (xdotool).</summary>
     Public Sub Xdotool(ByVal arguments As String)
         Using p As Process = Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False})

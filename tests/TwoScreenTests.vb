@@ -7,14 +7,7 @@ Imports WindowsApplication1.My
 Public Class TwoScreenTests
     Public Sub New()
         Assert.Equal(2, Screen.AllScreens.Length)
-        OnUi(Sub()
-                 For Each welcome As frmWelcome In Application.OpenForms.OfType(Of frmWelcome).ToList()
-                     welcome.Hide()
-                 Next
-                 Forms.frmMenu.Show()
-                 Forms.frmMenu.HideMenuItems()
-             End Sub)
-        Wait(300)
+        ShowMenu()
     End Sub
 
     <Fact>
