@@ -21,7 +21,7 @@ Public Class CaptureTests
         Assert.True(OnUi(Function() Forms.frmMenu.chkFileDisp1.Checked))
         Dim menu As Rectangle = OnUi(Function() Forms.frmMenu.Bounds)
         Dim onMenu As New Point(menu.X + 20, menu.Y + menu.Height \ 2)
-        Assert.Equal(MenuColour.ToArgb(), ScreenPixel(onMenu.X, onMenu.Y).ToArgb())
+        Assert.True(WaitUntil(Function() ScreenPixel(onMenu.X, onMenu.Y).ToArgb() = MenuColour.ToArgb()))
         Return onMenu
     End Function
 
@@ -36,12 +36,11 @@ Public Class CaptureTests
     Public Sub CopyScreenPutsTheCaptureOnTheClipboard()
         Dim onMenu As Point = StartCapture(Function() Forms.frmMenu.picCopy)
         Click(Function() Forms.frmMenu.btnFileContinue)
-        Wait(500)
+        Assert.True(WaitUntil(Function() OnUi(Function() Forms.frmInfo.lblInfo.Text) = "Screenshot sent to clipboard."))
         ' Mono's clipboard does not give its own image back, so the capture it was handed is read
         ' from the menu.
         Assert.True(OnUi(Function() Clipboard.ContainsImage()))
         AssertIsScreen(OnUi(Function() MenuField(Of Bitmap)("oBackground")), onMenu)
-        Assert.Equal("Screenshot sent to clipboard.", OnUi(Function() Forms.frmInfo.lblInfo.Text))
     End Sub
 
     <Fact>
@@ -55,16 +54,14 @@ Public Class CaptureTests
                      Forms.frmMenu.SaveFileDialog.FilterIndex = index
                  End Sub)
             Click(Function() Forms.frmMenu.btnFileContinue)
-            Wait(1500)
-            Xdotool("key Return")
-            Wait(1500)
+            AnswerBox("Return", False)
+            Assert.True(WaitUntil(Function() OnUi(Function() Forms.frmInfo.lblInfo.Text) = "Picture saved to: " & file))
             Using saved As New Bitmap(file)
                 Assert.Equal(formats(index - 1).Guid, saved.RawFormat.Guid)
                 Assert.Equal(Screen.PrimaryScreen.Bounds.Size, saved.Size)
                 ' The stroke and the overlay, in the formats that keep colours exactly.
                 If index <> 2 And index <> 3 Then AssertIsScreen(saved, onMenu)
             End Using
-            Assert.Equal("Picture saved to: " & file, OnUi(Function() Forms.frmInfo.lblInfo.Text))
         Next
     End Sub
     <Fact>
@@ -73,19 +70,13 @@ Public Class CaptureTests
         Dim before As Integer = If(Directory.Exists(printed), Directory.GetFiles(printed).Length, 0)
         Dim onMenu As Point = StartCapture(Function() Forms.frmMenu.picPrint)
         Click(Function() Forms.frmMenu.btnFileContinue)
-        Wait(1000)
-        Assert.True(OnUi(Function() Forms.frmPrint.Visible))
+        Assert.True(WaitUntil(Function() OnUi(Function() Forms.frmPrint.Visible)))
         AssertIsScreen(OnUi(Function() New Bitmap(Forms.frmPrint.picPreview.Image)), onMenu)
 
         Click(Function() Forms.frmPrint.btnPrint)
-        Wait(1500)
-        Xdotool("key Return")
-        For waited As Integer = 0 To 30
-            If Directory.Exists(printed) AndAlso Directory.GetFiles(printed).Length > before Then Exit For
-            Wait(1000)
-        Next
-        Assert.True(Directory.GetFiles(printed).Length > before)
-        Assert.False(OnUi(Function() Forms.frmPrint.Visible))
+        AnswerBox("Return", False)
+        Assert.True(WaitUntil(Function() Directory.Exists(printed) AndAlso Directory.GetFiles(printed).Length > before))
+        Assert.True(WaitUntil(Function() Not OnUi(Function() Forms.frmPrint.Visible)))
     End Sub
 
     <Fact>
@@ -94,13 +85,9 @@ Public Class CaptureTests
                  Forms.frmPrint.picPreview.Image = New Bitmap(10, 10)
                  Forms.frmPrint.Show()
              End Sub)
-        Wait(500)
-        Assert.True(OnUi(Function() Forms.frmMenu.Override))
+        Assert.True(WaitUntil(Function() OnUi(Function() Forms.frmMenu.Override)))
         Post(Sub() Forms.frmPrint.PageSetup.PerformClick())
-        Wait(1500)
-        Assert.True(OnUi(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.Modal)))
-        Xdotool("key Escape")
-        Wait(500)
+        AnswerBox("Escape", False)
         Click(Function() Forms.frmPrint.btnCancel)
         Assert.False(OnUi(Function() Forms.frmPrint.Visible Or Forms.frmMenu.Override))
     End Sub

@@ -25,11 +25,11 @@ Public Class DrawingTests
         For x As Integer = 120 To 200 Step 20
             Xdotool(String.Format("mousemove {0} {1}", x, Row))
         Next
-        Wait(300)
-        Dim cursor As Boolean = OnUi(Function() Forms.frmDrawing.Cursor Is Forms.frmDrawing.PenCursor)
+        Dim cursor As Boolean = WaitUntil(Function() OnUi(Function() Forms.frmDrawing.Cursor Is Forms.frmDrawing.PenCursor))
         Xdotool("mouseup 1 keyup ctrl+shift")
         Assert.True(cursor)
-        Assert.Equal(OnUi(Function() Forms.frmDrawing.Pencil.Color.ToArgb()), ScreenPixel(170, Row).ToArgb())
+        Dim pen As Integer = OnUi(Function() Forms.frmDrawing.Pencil.Color.ToArgb())
+        Assert.True(WaitUntil(Function() ScreenPixel(170, Row).ToArgb() = pen))
         Assert.False(OnUi(Function() Forms.frmDrawing.UsingPen))
     End Sub
 
@@ -42,20 +42,19 @@ Public Class DrawingTests
         For x As Integer = 360 To 400 Step 10
             Xdotool(String.Format("mousemove {0} {1}", x, Row))
         Next
-        Wait(300)
-        Dim cursor As Boolean = OnUi(Function() Forms.frmDrawing.Cursor Is Forms.frmDrawing.EraserCursor)
+        Dim cursor As Boolean = WaitUntil(Function() OnUi(Function() Forms.frmDrawing.Cursor Is Forms.frmDrawing.EraserCursor))
         Xdotool("mouseup 3 keyup ctrl+shift")
         Assert.True(cursor)
-        Assert.Equal(KeyColor.ToArgb(), ScreenPixel(375, Row).ToArgb())
+        Assert.True(WaitUntil(Function() ScreenPixel(375, Row).ToArgb() = KeyColor.ToArgb()))
         Assert.NotEqual(KeyColor.ToArgb(), ScreenPixel(450, Row).ToArgb())
     End Sub
 
     <Fact>
     Public Sub CtrlShiftAltClearsEveryStroke()
         DrawLine(1, 550, 650)
-        Assert.NotEqual(KeyColor.ToArgb(), ScreenPixel(600, Row).ToArgb())
+        Assert.True(WaitUntil(Function() ScreenPixel(600, Row).ToArgb() <> KeyColor.ToArgb()))
         Xdotool("keydown ctrl+shift keydown alt keyup alt keyup ctrl+shift")
-        Assert.Equal(KeyColor.ToArgb(), ScreenPixel(600, Row).ToArgb())
+        Assert.True(WaitUntil(Function() ScreenPixel(600, Row).ToArgb() = KeyColor.ToArgb()))
     End Sub
 
     <Fact>
@@ -86,7 +85,7 @@ Public Class DrawingTests
         Xdotool("mousemove 700 760")
         Wait(500)
         Drag(1, 700, Row, 800, Row)
-        Assert.NotEqual(KeyColor.ToArgb(), ScreenPixel(750, Row).ToArgb())
+        Assert.True(WaitUntil(Function() ScreenPixel(750, Row).ToArgb() <> KeyColor.ToArgb()))
 
         Xdotool("keydown ctrl+shift key x keyup ctrl+shift")
         Assert.False(OnUi(Function() Forms.frmMenu.tmrLock.Enabled))

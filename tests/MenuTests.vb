@@ -11,18 +11,16 @@ Public Class MenuTests
         Click(Function() Forms.frmMenu.picPen)
         OnUi(Sub() Forms.frmMenu.ColorDialog.Color = Color.Red)
         Click(Function() Forms.frmMenu.picColor)
-        Xdotool("key Return")
-        Wait(500)
+        AnswerBox("Return", False)
         Assert.Equal(Color.Red.ToArgb(), OnUi(Function() Forms.frmDrawing.Pencil.Color.ToArgb()))
         Assert.Equal(Color.Red.ToArgb(), OnUi(Function() Forms.frmMenu.picColor.BackColor.ToArgb()))
         Assert.Equal(Color.Red.ToArgb(), MySettings.Default.LineColor.ToArgb())
         Dim sample As Point = OnUi(Function() Forms.frmMenu.picPreview.PointToScreen(New Point(Forms.frmMenu.picPreview.Width \ 2, Forms.frmMenu.picPreview.Height \ 2)))
-        Assert.Equal(Color.Red.ToArgb(), ScreenPixel(sample.X, sample.Y).ToArgb())
+        Assert.True(WaitUntil(Function() ScreenPixel(sample.X, sample.Y).ToArgb() = Color.Red.ToArgb()))
 
         OnUi(Sub() Forms.frmMenu.ColorDialog.Color = Color.Blue)
         Click(Function() Forms.frmMenu.picColor)
-        Xdotool("key Escape")
-        Wait(500)
+        AnswerBox("Escape", False)
         Assert.Equal(Color.Red.ToArgb(), OnUi(Function() Forms.frmDrawing.Pencil.Color.ToArgb()))
         Assert.False(OnUi(Function() Forms.frmMenu.Override))
     End Sub
@@ -45,10 +43,13 @@ Public Class MenuTests
                                                                     Function() Forms.frmMenu.picFolder, Function() Forms.frmMenu.picHelp, Function() Forms.frmMenu.picClose}
             Dim centre As Point = OnUi(Function() icon().PointToScreen(New Point(icon().Width \ 2, icon().Height \ 2)))
             Xdotool("mousemove 0 0")
-            Dim shown As Integer = ScreenPixel(centre.X, centre.Y).ToArgb()
-            Assert.NotEqual(OnUi(Function() Forms.frmMenu.BackColor.ToArgb()), shown)
+            Dim shown As Integer
+            Assert.True(WaitUntil(Function()
+                                      shown = ScreenPixel(centre.X, centre.Y).ToArgb()
+                                      Return shown <> OnUi(Function() Forms.frmMenu.BackColor.ToArgb())
+                                  End Function))
             Xdotool(String.Format("mousemove {0} {1}", centre.X, centre.Y))
-            Assert.NotEqual(shown, ScreenPixel(centre.X, centre.Y).ToArgb())
+            Assert.True(WaitUntil(Function() ScreenPixel(centre.X, centre.Y).ToArgb() <> shown))
         Next
         Xdotool("mousemove 0 0")
     End Sub
@@ -97,10 +98,7 @@ Public Class MenuTests
                  displays().Clear()
                  check()
              End Sub)
-        Wait(1000)
-        Assert.True(MessageBoxOpen())
-        Xdotool("key Escape")
-        Wait(500)
+        AnswerBox("Escape")
         Assert.Single(displays())
         Assert.False(MySettings.Default.Display2)
     End Sub
@@ -109,10 +107,9 @@ Public Class MenuTests
     Public Sub HelpOpensTheOfflinePageAndClosingResetsOverride()
         Click(Function() Forms.frmMenu.picHelp)
         Click(Function() Forms.frmMenu.picShowHelp)
-        Wait(1000)
         ' Mono's WebBrowser has no engine and keeps no Url, so the page that frmHelp_Load names is
         ' looked for beside the program.
-        Assert.True(OnUi(Function() Forms.frmHelp.Visible))
+        Assert.True(WaitUntil(Function() OnUi(Function() Forms.frmHelp.Visible)))
         Assert.True(IO.File.Exists(IO.Path.GetDirectoryName(GetType(frmHelp).Assembly.Location) & "/Help/SketchHelp.htm"))
         OnUi(Sub() Forms.frmHelp.Close())
         Assert.False(OnUi(Function() Forms.frmMenu.Override))
@@ -121,8 +118,7 @@ Public Class MenuTests
     <Fact>
     Public Sub AboutOpensOnItsTabFromTheTrayAndTheMenu()
         OnUi(Sub() Forms.frmDrawing.MenuItemAbout.PerformClick())
-        Wait(300)
-        Assert.True(OnUi(Function() Forms.frmMisc.Visible AndAlso Forms.frmMisc.Tabs.SelectedTab Is Forms.frmMisc.tabAbout))
+        Assert.True(WaitUntil(Function() OnUi(Function() Forms.frmMisc.Visible AndAlso Forms.frmMisc.Tabs.SelectedTab Is Forms.frmMisc.tabAbout)))
         OnUi(Sub() Forms.frmMisc.Close())
 
         Click(Function() Forms.frmMenu.picHelp)
@@ -153,30 +149,23 @@ Public Class MenuTests
         OnUi(Sub() Forms.frmMenu.Hide())
         Click(Function() welcome.btnMenu)
         Click(Function() welcome.btnHelp)
-        Wait(1000)
+        Assert.True(WaitUntil(Function() OnUi(Function() Forms.frmHelp.Visible)))
         Assert.False(OnUi(Function() welcome.Visible))
-        Assert.True(OnUi(Function() Forms.frmHelp.Visible))
         OnUi(Sub() Forms.frmHelp.Close())
     End Sub
 
     <Fact>
     Public Sub ToastFadesInWaitsAndFadesOut()
         OnUi(Sub() Forms.frmMenu.ShowInfo("Toast"))
-        Wait(1500)
-        Assert.True(OnUi(Function() Forms.frmInfo.Visible AndAlso Forms.frmInfo.Opacity >= 0.75))
+        Assert.True(WaitUntil(Function() OnUi(Function() Forms.frmInfo.Visible AndAlso Forms.frmInfo.Opacity >= 0.75)))
         Assert.Equal("in", OnUi(Function() Forms.frmInfo.Fade))
-        Wait(4500)
-        Assert.Equal("out", OnUi(Function() Forms.frmInfo.Fade))
-        Assert.True(OnUi(Function() Forms.frmInfo.Opacity < 0.75))
+        Assert.True(WaitUntil(Function() OnUi(Function() Forms.frmInfo.Fade = "out" AndAlso Forms.frmInfo.Opacity < 0.75)))
     End Sub
 
     <Fact>
     Public Sub TrayExitAsksFirst()
         Post(Sub() Forms.frmDrawing.MenuItemExit.PerformClick())
-        Wait(1000)
-        Assert.True(MessageBoxOpen())
-        Xdotool("key Escape")
-        Wait(500)
+        AnswerBox("Escape")
         Assert.True(OnUi(Function() Forms.frmDrawing.Visible))
     End Sub
 End Class

@@ -56,6 +56,17 @@ Friend Module Program
         OnUi(Sub() Application.DoEvents())
     End Sub
 
+    ''' <summary>Looks at a condition until it holds, letting the program's thread run between looks, for
+    ''' up to 20 seconds; hands back whether it held.</summary>
+    Public Function WaitUntil(ByVal condition As Func(Of Boolean)) As Boolean
+        Dim deadline As Date = Date.Now.AddSeconds(20)
+        Do Until condition()
+            If Date.Now > deadline Then Return False
+            Wait(100)
+        Loop
+        Return True
+    End Function
+
     ''' <summary>Hides the welcome screen and shows the menu with none of its panels open.</summary>
     Public Sub ShowMenu()
         OnUi(Sub()
@@ -76,10 +87,27 @@ Friend Module Program
         Thread.Sleep(150)
     End Sub
 
-    ''' <summary>Whether a MsgBox is open (Mono's MessageBoxForm).</summary>
-    Public Function MessageBoxOpen() As Boolean
-        Return OnUi(Function() Application.OpenForms.Cast(Of Form).Any(Function(f) f.GetType().Name = "MessageBoxForm"))
+    ''' <summary>The MsgBox (Mono's MessageBoxForm), or else the modal dialog, that is open, or Nothing.</summary>
+    Public Function OpenBox(ByVal messageBox As Boolean) As Form
+        Return OnUi(Function() Application.OpenForms.Cast(Of Form).FirstOrDefault(
+            Function(f) f.Visible AndAlso If(messageBox, f.GetType().Name = "MessageBoxForm", f.Modal)))
     End Function
+
+    Public Function MessageBoxOpen() As Boolean
+        Return OpenBox(True) IsNot Nothing
+    End Function
+
+    ''' <summary>Waits for a MsgBox (or a modal dialog) to open, asserts that it did, answers it with a
+    ''' key and waits for it to close.</summary>
+    Public Sub AnswerBox(ByVal key As String, Optional ByVal messageBox As Boolean = True)
+        Dim box As Form = Nothing
+        Assert.True(WaitUntil(Function()
+                                  box = OpenBox(messageBox)
+                                  Return box IsNot Nothing
+                              End Function))
+        Xdotool("key " & key)
+        Assert.True(WaitUntil(Function() Not OnUi(Function() box.Visible)))
+    End Sub
 
     ''' <summary>A private field of the menu, such as the capture it last took; use inside OnUi only.</summary>
     Public Function MenuField(Of T)(ByVal name As String) As T

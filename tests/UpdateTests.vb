@@ -40,31 +40,17 @@ Public Class UpdateTests
     Public Sub AboutEnablesRatingsAndCheckAnswersBothWays()
         Publish(0)
         OnUi(Sub() Forms.frmMisc.Show())
-        Wait(1500)
-        Assert.True(OnUi(Function() Forms.frmMisc.btnFileForum.Enabled And Forms.frmMisc.btnAlroTra.Enabled))
+        Assert.True(WaitUntil(Function() OnUi(Function() Forms.frmMisc.btnFileForum.Enabled And Forms.frmMisc.btnAlroTra.Enabled)))
         Assert.Contains(OnUi(Function() MyProject.Application.Info.Version.Major & "."), OnUi(Function() Forms.frmMisc.lblCurVer.Text))
 
         OnUi(Sub() Forms.frmMisc.btnUpdateCheck.PerformClick())
-        Wait(2000)
-        Assert.True(OnUi(Function() Forms.frmMisc.lblUpToDate.Visible))
+        Assert.True(WaitUntil(Function() OnUi(Function() Forms.frmMisc.lblUpToDate.Visible)))
 
         Dim latest As String = Publish(1)
         OnUi(Sub() Forms.frmMisc.btnUpdateCheck.PerformClick())
-        Wait(2000)
-        Assert.True(MessageBoxOpen())
-        Xdotool("key Escape")
-        Wait(500)
+        AnswerBox("Escape")
         Assert.Equal("Latest Version: " & latest, OnUi(Function() Forms.frmMisc.lblLatest.Text))
         OnUi(Sub() Forms.frmMisc.Close())
-    End Sub
-
-    Private Shared Sub CloseMessageBoxes()
-        For i As Integer = 1 To 3
-            If Not MessageBoxOpen() Then Exit For
-            Xdotool("key Escape")
-            Wait(500)
-        Next
-        Assert.False(MessageBoxOpen())
     End Sub
 
     <Fact>
@@ -72,23 +58,22 @@ Public Class UpdateTests
         Dim text = Function() OnUi(Function() Forms.frmDrawing.MenuItemUpdate.Text)
         Publish(0)
         OnUi(Sub() Forms.frmDrawing.MenuItemUpdate.PerformClick())
-        Wait(1000)
-        Assert.Equal("No updates available", text())
-        Wait(2000)
-        Assert.Equal("Check for Updates", text())
+        Assert.True(WaitUntil(Function() text() = "No updates available"))
+        Assert.True(WaitUntil(Function() text() = "Check for Updates"))
 
         MySettings.Default("UpdateUrl") = "http://127.0.0.1:1/update.xml"
         OnUi(Sub() Forms.frmDrawing.MenuItemUpdate.PerformClick())
-        Wait(1500)
-        Assert.True(MessageBoxOpen())
-        CloseMessageBoxes()
-        Wait(2000)
+        ' The error is shown by the check and again when it completes.
+        AnswerBox("Escape")
+        AnswerBox("Escape")
+        Wait(1000)
+        Assert.False(MessageBoxOpen())
+        Assert.True(WaitUntil(Function() text() = "Check for Updates"))
 
         Publish(1)
         OnUi(Sub() Forms.frmDrawing.MenuItemUpdate.PerformClick())
-        Wait(1500)
-        Assert.True(MessageBoxOpen())
-        CloseMessageBoxes()
+        AnswerBox("Escape")
+        Assert.False(MessageBoxOpen())
         Assert.Equal("Update Available", text())
         OnUi(Sub() Forms.frmDrawing.MenuItemUpdate.Text = "Check for Updates")
     End Sub
@@ -101,8 +86,7 @@ Public Class UpdateTests
         Assert.False(OnUi(Function() Application.OpenForms.OfType(Of frmAutoUpdate).Any()))
         Publish(1)
         OnUi(Sub() Forms.frmAutoUpdate.Show())
-        Wait(2000)
-        Assert.True(OnUi(Function() Forms.frmAutoUpdate.tmrSlide.Enabled Or Forms.frmAutoUpdate.tmrWait.Enabled))
+        Assert.True(WaitUntil(Function() OnUi(Function() Forms.frmAutoUpdate.tmrSlide.Enabled Or Forms.frmAutoUpdate.tmrWait.Enabled)))
         OnUi(Sub() Forms.frmAutoUpdate.Close())
     End Sub
 
@@ -115,11 +99,8 @@ Public Class UpdateTests
                  Forms.frmDownloadProgress.Show()
                  Forms.frmDownloadProgress.DownloadUpdate(New Uri(download).AbsoluteUri, latest)
              End Sub)
-        Wait(2000)
+        AnswerBox("Escape")
         Assert.Equal("download", File.ReadAllText(target))
-        Assert.True(MessageBoxOpen())
-        Xdotool("key Escape")
-        Wait(500)
     End Sub
     <Fact>
     Public Sub CancelStopsTheDownloadWithoutOffer()
@@ -133,8 +114,8 @@ Public Class UpdateTests
              End Sub)
         Wait(500)
         Click(Function() Forms.frmDownloadProgress.btnCancel)
+        Assert.True(WaitUntil(Function() Not OnUi(Function() Application.OpenForms.OfType(Of frmDownloadProgress).Any())))
         Wait(1000)
-        Assert.False(OnUi(Function() Application.OpenForms.OfType(Of frmDownloadProgress).Any()))
         Assert.False(MessageBoxOpen())
         silent.Stop()
     End Sub
