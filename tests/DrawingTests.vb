@@ -17,17 +17,23 @@ Public Class DrawingTests
         Xdotool("keyup ctrl+shift")
     End Sub
 
+    ''' <summary>Holds Ctrl+Shift and drags along the row with a button; hands back whether the
+    ''' overlay showed the given cursor during the drag.</summary>
+    Private Function DragShows(ByVal button As Integer, ByVal x1 As Integer, ByVal x2 As Integer, ByVal cursor As Func(Of Cursor)) As Boolean
+        Xdotool(String.Format("mousemove {0} {1} keydown ctrl+shift", x1, Row))
+        Wait(300)
+        Xdotool("mousedown " & button)
+        For i As Integer = 1 To 5
+            Xdotool(String.Format("mousemove {0} {1}", x1 + (x2 - x1) * i \ 5, Row))
+        Next
+        Dim shown As Boolean = WaitUntil(Function() OnUi(Function() Forms.frmDrawing.Cursor Is cursor()))
+        Xdotool(String.Format("mouseup {0} keyup ctrl+shift", button))
+        Return shown
+    End Function
+
     <Fact>
     Public Sub LeftDragWithCtrlShiftDrawsInPenColourWithPenCursor()
-        Xdotool("mousemove 100 760 keydown ctrl+shift")
-        Wait(300)
-        Xdotool("mousedown 1")
-        For x As Integer = 120 To 200 Step 20
-            Xdotool(String.Format("mousemove {0} {1}", x, Row))
-        Next
-        Dim cursor As Boolean = WaitUntil(Function() OnUi(Function() Forms.frmDrawing.Cursor Is Forms.frmDrawing.PenCursor))
-        Xdotool("mouseup 1 keyup ctrl+shift")
-        Assert.True(cursor)
+        Assert.True(DragShows(1, 100, 200, Function() Forms.frmDrawing.PenCursor))
         Dim pen As Integer = OnUi(Function() Forms.frmDrawing.Pencil.Color.ToArgb())
         Assert.True(WaitUntil(Function() ScreenPixel(170, Row).ToArgb() = pen))
         Assert.False(OnUi(Function() Forms.frmDrawing.UsingPen))
@@ -36,15 +42,7 @@ Public Class DrawingTests
     <Fact>
     Public Sub RightDragErasesWhatItCrossesWithEraserCursor()
         DrawLine(1, 300, 500)
-        Xdotool(String.Format("mousemove 350 {0} keydown ctrl+shift", Row))
-        Wait(300)
-        Xdotool("mousedown 3")
-        For x As Integer = 360 To 400 Step 10
-            Xdotool(String.Format("mousemove {0} {1}", x, Row))
-        Next
-        Dim cursor As Boolean = WaitUntil(Function() OnUi(Function() Forms.frmDrawing.Cursor Is Forms.frmDrawing.EraserCursor))
-        Xdotool("mouseup 3 keyup ctrl+shift")
-        Assert.True(cursor)
+        Assert.True(DragShows(3, 350, 400, Function() Forms.frmDrawing.EraserCursor))
         Assert.True(WaitUntil(Function() ScreenPixel(375, Row).ToArgb() = KeyColor.ToArgb()))
         Assert.NotEqual(KeyColor.ToArgb(), ScreenPixel(450, Row).ToArgb())
     End Sub
