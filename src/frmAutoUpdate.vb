@@ -58,9 +58,12 @@ Public Class frmAutoUpdate
             Else
                 ''Exit, Already have latest version
                 haveLatestVersion = True
-                Me.Close()
+                ' The form is closed on its own thread.
+                Invoke(New MethodInvoker(AddressOf Me.Close))
             End If
         Catch ex As Exception
+            ' A failed check offers no update.
+            haveLatestVersion = True
         End Try
     End Sub
 

@@ -28,7 +28,10 @@ Public Class frmDownloadProgress
 #Region "Download Progress"
     Private Sub wc_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles wc.DownloadFileCompleted
         If downloadCancelled = False Then
-            If MsgBox("Download complete! Do you want to close Sketch It and install the update now?", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            ' A failed download leaves a missing or partial file, which is not offered.
+            If e.Error IsNot Nothing Then
+                MsgBox("The update could not be downloaded: " & e.Error.Message, MsgBoxStyle.Critical)
+            ElseIf MsgBox("Download complete! Do you want to close Sketch It and install the update now?", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 Try
                     System.Diagnostics.Process.Start(IO.Path.GetTempPath & updateFilename)
                     End

@@ -68,10 +68,6 @@ Public Class frmDrawing
     Private Sub frmDrawing_Load(ByVal sender As Object, _
                                 ByVal e As System.EventArgs) _
                                 Handles MyBase.Load
-        ' Lets the BackgroundWorker DoWork handlers below change MenuItemUpdate from a worker
-        ' thread without throwing.
-        Control.CheckForIllegalCrossThreadCalls = False
-
         'Stores the initial window style and makes the window transparent
         m_InitialStyle = GetWindowLong(Me.Handle, GWL.ExStyle)
         ' Must run after m_InitialStyle is read, because both style methods OR their flags onto
@@ -106,8 +102,8 @@ Public Class frmDrawing
         LoadCursors()
 
         'Indicate version in SketchIcon and Close button
-        SketchIcon.Text = "Sketch It! " & String.Format(My.Application.Info.Version.Major, My.Application.Info.Version.Minor)
-        MenuItemExit.Text = "Exit Sketch It! " & String.Format(My.Application.Info.Version.Major, My.Application.Info.Version.Minor)
+        SketchIcon.Text = "Sketch It! " & String.Format("{0}.{1}", My.Application.Info.Version.Major, My.Application.Info.Version.Minor)
+        MenuItemExit.Text = "Exit Sketch It! " & String.Format("{0}.{1}", My.Application.Info.Version.Major, My.Application.Info.Version.Minor)
 
         'Settings
         Pencil.Color = My.Settings.LineColor
@@ -137,7 +133,7 @@ Public Class frmDrawing
                                ByVal e As System.EventArgs) _
                                Handles MenuItemExit.Click
         Dim Close As Integer
-        Close = MsgBox("Are you sure you want to close Sketch It " & String.Format(My.Application.Info.Version.Major, My.Application.Info.Version.Minor) & "?", _
+        Close = MsgBox("Are you sure you want to close Sketch It " & String.Format("{0}.{1}", My.Application.Info.Version.Major, My.Application.Info.Version.Minor) & "?", _
                    MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Quit?")
         If Close = vbYes Then
             ' Disposing the icon removes it from the notification area before End stops the
@@ -314,6 +310,8 @@ Public Class frmDrawing
 
     Private Sub frmDrawing_Resize(ByVal sender As Object, _
                                   ByVal e As System.EventArgs) Handles MyBase.Resize
+        ' The Graphics of the old size is released before one of the new size is made.
+        If Line IsNot Nothing Then Line.Dispose()
         Line = Graphics.FromHwnd(Handle)
     End Sub
 
@@ -383,35 +381,36 @@ Public Class frmDrawing
         Dim update As New Updater
 
         Try
+            ' err is shown by RunWorkerCompleted. The menu item belongs to the UI thread, so it is
+            ' changed there through Invoke.
             If update.HaveLatestVersion() = False Then
                 err = update.LastError
-                If Not err = "" Then
-                    MsgBox(err)
-                End If
-                MenuItemUpdate.Image = My.Resources.arrow_rotate_anticlockwise
-                MenuItemUpdate.Text = "Update Available"
+                Invoke(New MethodInvoker(Sub()
+                                             MenuItemUpdate.Image = My.Resources.arrow_rotate_anticlockwise
+                                             MenuItemUpdate.Text = "Update Available"
+                                         End Sub))
                 haveLatestVersion = False
                 downloadURL = update.DownloadLink
                 latestVersion = update.LatestVersion
             Else
                 err = update.LastError
-                If Not err = "" Then
-                    MsgBox(err)
-                End If
-                MenuItemUpdate.Image = My.Resources.arrow_rotate_anticlockwise
+                Invoke(New MethodInvoker(Sub() MenuItemUpdate.Image = My.Resources.arrow_rotate_anticlockwise))
                 haveLatestVersion = True
                 latestVersion = update.LatestVersion
                 ' If the message worker is still busy, the text is reset directly. Otherwise
                 ' BackgroundMessage shows "No updates available" for 2 seconds first.
                 If BackgroundMessage.IsBusy = True Then
-                    MenuItemUpdate.Text = "Check for Updates"
+                    Invoke(New MethodInvoker(Sub() MenuItemUpdate.Text = "Check for Updates"))
                 Else
                     BackgroundMessage.RunWorkerAsync()
                 End If
 
             End If
         Catch ex As Exception
-            MsgBox(ex.Message)
+            ' A failed check is shown by RunWorkerCompleted, which then offers no download, and
+            ' the item can be clicked again.
+            err = ex.Message
+            Invoke(New MethodInvoker(Sub() MenuItemUpdate.Text = "Check for Updates"))
         End Try
     End Sub
 
@@ -437,9 +436,9 @@ Public Class frmDrawing
     End Sub
 
     Private Sub BackgroundMessage_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundMessage.DoWork
-        MenuItemUpdate.Text = "No updates available"
+        Invoke(New MethodInvoker(Sub() MenuItemUpdate.Text = "No updates available"))
         Threading.Thread.Sleep(2000)
-        MenuItemUpdate.Text = "Check for Updates"
+        Invoke(New MethodInvoker(Sub() MenuItemUpdate.Text = "Check for Updates"))
 
     End Sub
 

@@ -210,9 +210,13 @@ Public Class frmMenu
     Private Sub chkLock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkLock.Click
         HideMenuItems()
         ' HideMenuItems also hides the lock warning. The warning is shown again only when the box
-        ' becomes checked. tmrLock itself is switched only in btnWarnContinue_Click.
+        ' becomes checked; tmrLock is then switched on in btnWarnContinue_Click. Unticking the box
+        ' ends the lock as Ctrl+Shift+X does.
         If chkLock.Checked = True Then
             ShowLockWarning()
+        Else
+            tmrLock.Enabled = False
+            frmDrawing.Drawing = False
         End If
     End Sub
     ' The tmrLock timer continually allows or blocks drawing,
@@ -479,11 +483,12 @@ Public Class frmMenu
             ' If a monitor was removed, fall back to the primary screen.
             ' If a monitor was added, ask whether to extend the drawing form onto it.
             If CurrentScreens > Screen.AllScreens.Length Then
-                ' Forgets display 2 and saves that choice, so the next start also uses the primary
-                ' screen.
+                ' Forgets display 2 and saves that choice, with display 1, so the next start also
+                ' uses the primary screen.
                 GetDisplays()
                 SetPrimary()
                 chkDisplay2.Checked = False
+                My.Settings.Display1 = True
                 My.Settings.Display2 = False
             ElseIf CurrentScreens < Screen.AllScreens.Length Then
                 ' The list is refreshed before the prompt. A timer tick while the message box is
@@ -751,6 +756,7 @@ Public Class frmMenu
 
         ' Draw the line.
         g.DrawLine(frmDrawing.Pencil, p1.X, p1.Y, p2.X, p2.Y)
+        g.Dispose()
     End Sub
 
     Private Sub PositionForm()

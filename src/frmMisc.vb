@@ -10,10 +10,6 @@ Public Class frmMisc
     Dim latestVersion As String
 
     Private Sub frmMisc_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' DoWork sets lblLatest.Text from a worker thread; this turns off the cross-thread check
-        ' that would otherwise throw there.
-        Control.CheckForIllegalCrossThreadCalls = False
-
         currentVersion = My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor
         lblCurVer.Text = "Current Version: " & currentVersion
 
@@ -49,23 +45,23 @@ Public Class frmMisc
     Private Sub backgroundUpdate_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles backgroundUpdate.DoWork
         Dim updates As New Updater
         Try
+            ' err is shown by RunWorkerCompleted. The label belongs to the UI thread, so it is
+            ' changed there through Invoke.
             If Not updates.HaveLatestVersion() Then
                 err = updates.LastError
-                If err <> "" Then MsgBox(err)
-                lblLatest.Text = "Latest Version: " & updates.LatestVersion
+                Invoke(New MethodInvoker(Sub() lblLatest.Text = "Latest Version: " & updates.LatestVersion))
                 haveLatestVersion = False
                 ' downloadURL is only set when a newer version exists.
                 downloadURL = updates.DownloadLink
                 latestVersion = updates.LatestVersion
             Else
                 err = updates.LastError
-                If err <> "" Then MsgBox(err)
-                lblLatest.Text = "Latest Version: " & updates.LatestVersion
+                Invoke(New MethodInvoker(Sub() lblLatest.Text = "Latest Version: " & updates.LatestVersion))
                 haveLatestVersion = True
                 latestVersion = updates.LatestVersion
             End If
         Catch ex As Exception
-            MsgBox(ex.Message)
+            err = ex.Message
         End Try
     End Sub
 

@@ -7,6 +7,7 @@ Public Class frmPrint
             PrintDocument.PrinterSettings = PrintDialog.PrinterSettings
             PrintDocument.Print()
             Me.Hide()
+            frmMenu.Override = False
         End If
 
     End Sub
@@ -37,7 +38,7 @@ Public Class frmPrint
     End Sub
 
     ''' <summary>
-    ''' Override is True while shown; Cancel, Close and disposal reset it.
+    ''' Override is True while shown; Print, Cancel, Close and disposal reset it.
     ''' </summary>
     Private Sub frmPrint_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         frmMenu.Override = True

@@ -77,6 +77,7 @@ Public Class CaptureTests
         AnswerBox("Return", False)
         Assert.True(WaitUntil(Function() Directory.Exists(printed) AndAlso Directory.GetFiles(printed).Length > before))
         Assert.True(WaitUntil(Function() Not OnUi(Function() Forms.frmPrint.Visible)))
+        Assert.False(OnUi(Function() Forms.frmMenu.Override))
     End Sub
 
     <Fact>

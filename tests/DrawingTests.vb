@@ -89,5 +89,22 @@ Public Class DrawingTests
         Assert.False(OnUi(Function() Forms.frmMenu.tmrLock.Enabled))
         Assert.False(OnUi(Function() Forms.frmDrawing.Drawing))
         Assert.Equal("Pen lock disabled", OnUi(Function() Forms.frmInfo.lblInfo.Text))
+
+        ' Unticking the box in the menu also ends the lock. While it is on, the pointer rests on
+        ' the menu before a click, so that the click does not draw.
+        Xdotool("mousemove 100 700 keydown ctrl+shift key z keyup ctrl+shift")
+        Click(Function() Forms.frmMenu.picFolder)
+        Click(Function() Forms.frmMenu.chkLock)
+        Click(Function() Forms.frmMenu.btnWarnContinue)
+        Xdotool("keydown ctrl+shift key z keyup ctrl+shift")
+        For Each control As Func(Of Control) In New Func(Of Control)() {Function() Forms.frmMenu.picFolder, Function() Forms.frmMenu.chkLock}
+            Dim p As Point = OnUi(Function() control().PointToScreen(New Point(control().Width \ 2, control().Height \ 2)))
+            Xdotool(String.Format("mousemove {0} {1}", p.X, p.Y))
+            Wait(300)
+            Click(control)
+        Next
+        Xdotool("mousemove 700 760")
+        Wait(500)
+        Assert.False(OnUi(Function() Forms.frmMenu.chkLock.Checked Or Forms.frmMenu.tmrLock.Enabled Or Forms.frmDrawing.Drawing))
     End Sub
 End Class

@@ -3,7 +3,18 @@ Imports WindowsApplication1.My
 
 <Collection("Program")>
 Public Class UpdateTests
+    Implements IDisposable
     Private ReadOnly download As String = Path.Combine(Path.GetTempPath(), "update-download.bin")
+
+    Public Sub New()
+        ' The checks change the forms from the program's thread only; a change from a worker
+        ' thread then throws.
+        Control.CheckForIllegalCrossThreadCalls = True
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Control.CheckForIllegalCrossThreadCalls = False
+    End Sub
 
     ''' <summary>Points UpdateUrl at an update XML naming this version plus the given step.</summary>
     Private Function Publish(ByVal minorStep As Integer) As String
@@ -63,8 +74,7 @@ Public Class UpdateTests
 
         MySettings.Default("UpdateUrl") = "http://127.0.0.1:1/update.xml"
         OnUi(Sub() Forms.frmDrawing.MenuItemUpdate.PerformClick())
-        ' The error is shown by the check and again when it completes.
-        AnswerBox("Escape")
+        ' The error is shown once, when the check completes.
         AnswerBox("Escape")
         Wait(1000)
         Assert.False(MessageBoxOpen())
@@ -101,6 +111,20 @@ Public Class UpdateTests
              End Sub)
         AnswerBox("Escape")
         Assert.Equal("download", File.ReadAllText(target))
+
+        ' A download that fails says so and offers nothing to start.
+        File.Delete(download)
+        OnUi(Sub()
+                 Forms.frmDownloadProgress.Show()
+                 Forms.frmDownloadProgress.DownloadUpdate(New Uri(download).AbsoluteUri, latest)
+             End Sub)
+        Dim box As Form = Nothing
+        Assert.True(WaitUntil(Function()
+                                  box = OpenBox(True)
+                                  Return box IsNot Nothing
+                              End Function))
+        Assert.DoesNotContain("Yes", OnUi(Function() String.Join(",", box.Controls.Cast(Of Control).Select(Function(c) c.Text))))
+        AnswerBox("Escape")
     End Sub
     <Fact>
     Public Sub CancelStopsTheDownloadWithoutOffer()
