@@ -30,7 +30,7 @@ Partial Class frmPrint
         Me.PageSetup = New System.Windows.Forms.ToolStripMenuItem
         Me.Print = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
-        Me.Close = New System.Windows.Forms.ToolStripMenuItem
+        Me.CloseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.btnCancel = New System.Windows.Forms.Button
         Me.btnPrint = New System.Windows.Forms.Button
         Me.PrintDialog = New System.Windows.Forms.PrintDialog
@@ -84,7 +84,7 @@ Partial Class frmPrint
         '
         'FileToolStripMenuItem
         '
-        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PageSetup, Me.Print, Me.ToolStripSeparator1, Me.Close})
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PageSetup, Me.Print, Me.ToolStripSeparator1, Me.CloseToolStripMenuItem})
         Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
         Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
         Me.FileToolStripMenuItem.Text = "&File"
@@ -108,12 +108,12 @@ Partial Class frmPrint
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(130, 6)
         '
-        'Close
+        'CloseToolStripMenuItem
         '
-        Me.Close.Image = My.Resources.Resources.cancel
-        Me.Close.Name = "Close"
-        Me.Close.Size = New System.Drawing.Size(133, 22)
-        Me.Close.Text = "Close"
+        Me.CloseToolStripMenuItem.Image = My.Resources.Resources.cancel
+        Me.CloseToolStripMenuItem.Name = "CloseToolStripMenuItem"
+        Me.CloseToolStripMenuItem.Size = New System.Drawing.Size(133, 22)
+        Me.CloseToolStripMenuItem.Text = "Close"
         '
         'btnCancel
         '
@@ -183,7 +183,7 @@ Partial Class frmPrint
     Friend WithEvents PageSetup As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Print As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents Close As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrintDialog As System.Windows.Forms.PrintDialog
     Friend WithEvents PrintDocument As System.Drawing.Printing.PrintDocument
     Friend WithEvents PageSetupDialog As System.Windows.Forms.PageSetupDialog

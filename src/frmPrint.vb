@@ -26,7 +26,7 @@ Public Class frmPrint
 
     End Sub
 
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click, Close.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click, CloseToolStripMenuItem.Click
         Me.Hide()
         frmMenu.Override = False
     End Sub
