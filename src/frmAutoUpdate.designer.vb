@@ -24,9 +24,9 @@ Partial Class frmAutoUpdate
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Me.picDownload = New System.Windows.Forms.PictureBox
-        Me.lblUpdate_01 = New System.Windows.Forms.Label
+        Me.lblUpdateAvailable = New System.Windows.Forms.Label
         Me.lblUpdate = New System.Windows.Forms.Label
-        Me.lblUpdate_02 = New System.Windows.Forms.Label
+        Me.lblClickToInstall = New System.Windows.Forms.Label
         Me.tmrSlide = New System.Windows.Forms.Timer(Me.components)
         Me.tmrWait = New System.Windows.Forms.Timer(Me.components)
         Me.BackgroundAutoUpdate = New System.ComponentModel.BackgroundWorker
@@ -44,16 +44,16 @@ Partial Class frmAutoUpdate
         Me.picDownload.TabIndex = 0
         Me.picDownload.TabStop = False
         '
-        'lblUpdate_01
+        'lblUpdateAvailable
         '
-        Me.lblUpdate_01.BackColor = System.Drawing.Color.Transparent
-        Me.lblUpdate_01.Font = New System.Drawing.Font("Comic Sans MS", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblUpdate_01.Location = New System.Drawing.Point(1, 133)
-        Me.lblUpdate_01.Name = "lblUpdate_01"
-        Me.lblUpdate_01.Size = New System.Drawing.Size(186, 30)
-        Me.lblUpdate_01.TabIndex = 1
-        Me.lblUpdate_01.Text = "An Update Is Available!"
-        Me.lblUpdate_01.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblUpdateAvailable.BackColor = System.Drawing.Color.Transparent
+        Me.lblUpdateAvailable.Font = New System.Drawing.Font("Comic Sans MS", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblUpdateAvailable.Location = New System.Drawing.Point(1, 133)
+        Me.lblUpdateAvailable.Name = "lblUpdateAvailable"
+        Me.lblUpdateAvailable.Size = New System.Drawing.Size(186, 30)
+        Me.lblUpdateAvailable.TabIndex = 1
+        Me.lblUpdateAvailable.Text = "An Update Is Available!"
+        Me.lblUpdateAvailable.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lblUpdate
         '
@@ -66,16 +66,16 @@ Partial Class frmAutoUpdate
         Me.lblUpdate.Text = "Sketch It! Update"
         Me.lblUpdate.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'lblUpdate_02
+        'lblClickToInstall
         '
-        Me.lblUpdate_02.BackColor = System.Drawing.Color.Transparent
-        Me.lblUpdate_02.Font = New System.Drawing.Font("Comic Sans MS", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblUpdate_02.Location = New System.Drawing.Point(17, 158)
-        Me.lblUpdate_02.Name = "lblUpdate_02"
-        Me.lblUpdate_02.Size = New System.Drawing.Size(153, 30)
-        Me.lblUpdate_02.TabIndex = 4
-        Me.lblUpdate_02.Text = "Click to Install"
-        Me.lblUpdate_02.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblClickToInstall.BackColor = System.Drawing.Color.Transparent
+        Me.lblClickToInstall.Font = New System.Drawing.Font("Comic Sans MS", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblClickToInstall.Location = New System.Drawing.Point(17, 158)
+        Me.lblClickToInstall.Name = "lblClickToInstall"
+        Me.lblClickToInstall.Size = New System.Drawing.Size(153, 30)
+        Me.lblClickToInstall.TabIndex = 4
+        Me.lblClickToInstall.Text = "Click to Install"
+        Me.lblClickToInstall.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'tmrSlide
         '
@@ -96,9 +96,9 @@ Partial Class frmAutoUpdate
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.ActiveCaption
         Me.ClientSize = New System.Drawing.Size(189, 202)
-        Me.Controls.Add(Me.lblUpdate_02)
+        Me.Controls.Add(Me.lblClickToInstall)
         Me.Controls.Add(Me.lblUpdate)
-        Me.Controls.Add(Me.lblUpdate_01)
+        Me.Controls.Add(Me.lblUpdateAvailable)
         Me.Controls.Add(Me.picDownload)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Name = "frmAutoUpdate"
@@ -109,9 +109,9 @@ Partial Class frmAutoUpdate
 
     End Sub
     Friend WithEvents picDownload As System.Windows.Forms.PictureBox
-    Friend WithEvents lblUpdate_01 As System.Windows.Forms.Label
+    Friend WithEvents lblUpdateAvailable As System.Windows.Forms.Label
     Friend WithEvents lblUpdate As System.Windows.Forms.Label
-    Friend WithEvents lblUpdate_02 As System.Windows.Forms.Label
+    Friend WithEvents lblClickToInstall As System.Windows.Forms.Label
     Friend WithEvents tmrSlide As System.Windows.Forms.Timer
     Friend WithEvents tmrWait As System.Windows.Forms.Timer
     Friend WithEvents BackgroundAutoUpdate As System.ComponentModel.BackgroundWorker

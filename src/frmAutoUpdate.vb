@@ -68,7 +68,7 @@ Public Class frmAutoUpdate
     End Sub
 
     Private Sub picDownload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles picDownload.Click, _
-        lblUpdate.Click, lblUpdate_01.Click, lblUpdate_02.Click, MyBase.Click
+        lblUpdate.Click, lblUpdateAvailable.Click, lblClickToInstall.Click, MyBase.Click
         frmDownloadProgress.Show()
         frmDownloadProgress.DownloadUpdate(downloadURL, latestVersion)
         Me.Close()

@@ -31,18 +31,18 @@ Partial Class frmMisc
         Me.lblUpToDate = New System.Windows.Forms.Label
         Me.lblLatest = New System.Windows.Forms.Label
         Me.lblCurVer = New System.Windows.Forms.Label
-        Me.lblUpdates_01 = New System.Windows.Forms.Label
+        Me.lblUpdatesTitle = New System.Windows.Forms.Label
         Me.picUpdate = New System.Windows.Forms.PictureBox
         Me.tabAbout = New System.Windows.Forms.TabPage
         Me.WebBrowser = New System.Windows.Forms.WebBrowser
         Me.linkSketchIt = New System.Windows.Forms.LinkLabel
-        Me.lblAbout_01 = New System.Windows.Forms.Label
+        Me.lblAboutTitle = New System.Windows.Forms.Label
         Me.picAbout = New System.Windows.Forms.PictureBox
         Me.tabReview = New System.Windows.Forms.TabPage
         Me.btnAlroTra = New System.Windows.Forms.Button
         Me.btnFileForum = New System.Windows.Forms.Button
         Me.lblRate = New System.Windows.Forms.Label
-        Me.lblRate_01 = New System.Windows.Forms.Label
+        Me.lblRateTitle = New System.Windows.Forms.Label
         Me.picRate = New System.Windows.Forms.PictureBox
         Me.imlTabs = New System.Windows.Forms.ImageList(Me.components)
         Me.backgroundUpdate = New System.ComponentModel.BackgroundWorker
@@ -80,7 +80,7 @@ Partial Class frmMisc
         Me.tabUpdate.Controls.Add(Me.lblUpToDate)
         Me.tabUpdate.Controls.Add(Me.lblLatest)
         Me.tabUpdate.Controls.Add(Me.lblCurVer)
-        Me.tabUpdate.Controls.Add(Me.lblUpdates_01)
+        Me.tabUpdate.Controls.Add(Me.lblUpdatesTitle)
         Me.tabUpdate.Controls.Add(Me.picUpdate)
         Me.tabUpdate.ImageKey = "network2_1.png"
         Me.tabUpdate.Location = New System.Drawing.Point(71, 4)
@@ -141,15 +141,15 @@ Partial Class frmMisc
         Me.lblCurVer.TabIndex = 3
         Me.lblCurVer.Text = "Current Version:"
         '
-        'lblUpdates_01
+        'lblUpdatesTitle
         '
-        Me.lblUpdates_01.Font = New System.Drawing.Font("Comic Sans MS", 27.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblUpdates_01.Location = New System.Drawing.Point(6, 8)
-        Me.lblUpdates_01.Name = "lblUpdates_01"
-        Me.lblUpdates_01.Size = New System.Drawing.Size(312, 64)
-        Me.lblUpdates_01.TabIndex = 1
-        Me.lblUpdates_01.Text = "Sketch It Updates"
-        Me.lblUpdates_01.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblUpdatesTitle.Font = New System.Drawing.Font("Comic Sans MS", 27.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblUpdatesTitle.Location = New System.Drawing.Point(6, 8)
+        Me.lblUpdatesTitle.Name = "lblUpdatesTitle"
+        Me.lblUpdatesTitle.Size = New System.Drawing.Size(312, 64)
+        Me.lblUpdatesTitle.TabIndex = 1
+        Me.lblUpdatesTitle.Text = "Sketch It Updates"
+        Me.lblUpdatesTitle.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'picUpdate
         '
@@ -166,7 +166,7 @@ Partial Class frmMisc
         Me.tabAbout.BackColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.tabAbout.Controls.Add(Me.WebBrowser)
         Me.tabAbout.Controls.Add(Me.linkSketchIt)
-        Me.tabAbout.Controls.Add(Me.lblAbout_01)
+        Me.tabAbout.Controls.Add(Me.lblAboutTitle)
         Me.tabAbout.Controls.Add(Me.picAbout)
         Me.tabAbout.ImageKey = "Symbol-Information.png"
         Me.tabAbout.Location = New System.Drawing.Point(71, 4)
@@ -195,15 +195,15 @@ Partial Class frmMisc
         Me.linkSketchIt.TabStop = True
         Me.linkSketchIt.Text = "Go to the Sketch It! website"
         '
-        'lblAbout_01
+        'lblAboutTitle
         '
-        Me.lblAbout_01.Font = New System.Drawing.Font("Comic Sans MS", 26.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblAbout_01.Location = New System.Drawing.Point(6, 5)
-        Me.lblAbout_01.Name = "lblAbout_01"
-        Me.lblAbout_01.Size = New System.Drawing.Size(312, 64)
-        Me.lblAbout_01.TabIndex = 3
-        Me.lblAbout_01.Text = "About Sketch It"
-        Me.lblAbout_01.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblAboutTitle.Font = New System.Drawing.Font("Comic Sans MS", 26.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblAboutTitle.Location = New System.Drawing.Point(6, 5)
+        Me.lblAboutTitle.Name = "lblAboutTitle"
+        Me.lblAboutTitle.Size = New System.Drawing.Size(312, 64)
+        Me.lblAboutTitle.TabIndex = 3
+        Me.lblAboutTitle.Text = "About Sketch It"
+        Me.lblAboutTitle.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'picAbout
         '
@@ -221,7 +221,7 @@ Partial Class frmMisc
         Me.tabReview.Controls.Add(Me.btnAlroTra)
         Me.tabReview.Controls.Add(Me.btnFileForum)
         Me.tabReview.Controls.Add(Me.lblRate)
-        Me.tabReview.Controls.Add(Me.lblRate_01)
+        Me.tabReview.Controls.Add(Me.lblRateTitle)
         Me.tabReview.Controls.Add(Me.picRate)
         Me.tabReview.ImageKey = "Thumbs_Up.png"
         Me.tabReview.Location = New System.Drawing.Point(71, 4)
@@ -263,15 +263,15 @@ Partial Class frmMisc
             "ketch It."
         Me.lblRate.TextAlign = System.Drawing.ContentAlignment.TopCenter
         '
-        'lblRate_01
+        'lblRateTitle
         '
-        Me.lblRate_01.Font = New System.Drawing.Font("Comic Sans MS", 26.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblRate_01.Location = New System.Drawing.Point(6, 5)
-        Me.lblRate_01.Name = "lblRate_01"
-        Me.lblRate_01.Size = New System.Drawing.Size(312, 64)
-        Me.lblRate_01.TabIndex = 5
-        Me.lblRate_01.Text = "Rate Sketch It"
-        Me.lblRate_01.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblRateTitle.Font = New System.Drawing.Font("Comic Sans MS", 26.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblRateTitle.Location = New System.Drawing.Point(6, 5)
+        Me.lblRateTitle.Name = "lblRateTitle"
+        Me.lblRateTitle.Size = New System.Drawing.Size(312, 64)
+        Me.lblRateTitle.TabIndex = 5
+        Me.lblRateTitle.Text = "Rate Sketch It"
+        Me.lblRateTitle.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'picRate
         '
@@ -324,11 +324,11 @@ Partial Class frmMisc
     Friend WithEvents tabAbout As System.Windows.Forms.TabPage
     Friend WithEvents imlTabs As System.Windows.Forms.ImageList
     Friend WithEvents tabReview As System.Windows.Forms.TabPage
-    Friend WithEvents lblUpdates_01 As System.Windows.Forms.Label
+    Friend WithEvents lblUpdatesTitle As System.Windows.Forms.Label
     Friend WithEvents picUpdate As System.Windows.Forms.PictureBox
-    Friend WithEvents lblAbout_01 As System.Windows.Forms.Label
+    Friend WithEvents lblAboutTitle As System.Windows.Forms.Label
     Friend WithEvents picAbout As System.Windows.Forms.PictureBox
-    Friend WithEvents lblRate_01 As System.Windows.Forms.Label
+    Friend WithEvents lblRateTitle As System.Windows.Forms.Label
     Friend WithEvents picRate As System.Windows.Forms.PictureBox
     Friend WithEvents btnUpdateCheck As System.Windows.Forms.Button
     Friend WithEvents lblCurVer As System.Windows.Forms.Label
