@@ -132,10 +132,10 @@ Public Class frmDrawing
     Private Sub MenuItemExit_Click(ByVal sender As Object, _
                                ByVal e As System.EventArgs) _
                                Handles MenuItemExit.Click
-        Dim Close As Integer
-        Close = MsgBox("Are you sure you want to close Sketch It " & String.Format("{0}.{1}", My.Application.Info.Version.Major, My.Application.Info.Version.Minor) & "?", _
+        Dim response As Integer
+        response = MsgBox("Are you sure you want to close Sketch It " & String.Format("{0}.{1}", My.Application.Info.Version.Major, My.Application.Info.Version.Minor) & "?", _
                    MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Quit?")
-        If Close = vbYes Then
+        If response = vbYes Then
             ' Disposing the icon removes it from the notification area before End stops the
             ' process.
             SketchIcon.Dispose()
@@ -359,7 +359,7 @@ Public Class frmDrawing
     Private Sub MenuItemUpdate_Click(ByVal sender As System.Object, _
                                      ByVal e As System.EventArgs) Handles MenuItemUpdate.Click
         ' The menu text doubles as this item's state. These Case strings must match exactly the
-        ' texts set at 458, 483, 496 and 529.
+        ' texts set in BackgroundUpdate_DoWork and BackgroundMessage_DoWork.
         Select Case MenuItemUpdate.Text
             Case "Check for Updates"
                 MenuItemUpdate.Text = "Checking for Updates..."
