@@ -105,7 +105,7 @@ Public Class frmMenu
         Dim sInitData As String = ""
         Dim hDc As Integer
         Dim hMDC As Integer
-        Dim oldbit_ As Integer
+        Dim oldBitmap As Integer
         Dim HPic As Integer
         Dim nH, nW, R, XX, YY, XL, YL As Integer
         ' The screen DC is the source and the compatible memory DC is the target. Both are deleted
@@ -157,13 +157,13 @@ Public Class frmMenu
         End If
 
         HPic = CreateCompatibleBitmap(hDc, nW, nH)
-        oldbit_ = SelectObject(hMDC, HPic)
+        oldBitmap = SelectObject(hMDC, HPic)
         ' The first handle is the destination, whatever the parameter names say. The memory DC
         ' receives nW x nH pixels read from the screen, starting at XX,YY.
         R = BitBlt(hMDC, 0, 0, nW, nH, hDc, XX, YY, SRCCOPY)
         ' The bitmap is swapped back out of the memory DC before conversion. This returns it to a
         ' state where Image.FromHbitmap can read it.
-        HPic = SelectObject(hMDC, oldbit_)
+        HPic = SelectObject(hMDC, oldBitmap)
         R = DeleteDC(hDc)
         R = DeleteDC(hMDC)
         Me.oBackground = Image.FromHbitmap(New System.IntPtr(HPic))
@@ -251,10 +251,10 @@ Public Class frmMenu
 
     Private Sub TrackBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar.Scroll
         ' Set the line size to correspond to the pen size selector.
-        frmDrawing.Pencil.Width = CSng(TrackBar.Value)
+        frmDrawing.Pencil.Width = TrackBar.Value
         ' The eraser is always twice the pen width. The TrackBar range 1..25 gives eraser widths
         ' 2..50.
-        frmDrawing.Eraser.Width = CSng(TrackBar.Value * 2)
+        frmDrawing.Eraser.Width = TrackBar.Value * 2
         My.Settings.LineSize = TrackBar.Value
         ' Update the sample line.
         DrawSample()
