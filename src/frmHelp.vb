@@ -8,7 +8,7 @@ Public Class frmHelp
 
     Private Sub frmHelp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Offline help must sit in a Help folder beside the executable.
-        Dim HelpPath As New Uri(My.Application.Info.DirectoryPath.ToString + "/Help/SketchHelp.htm")
+        Dim HelpPath As New Uri(My.Application.Info.DirectoryPath + "/Help/SketchHelp.htm")
         Me.BrowserOffline.Url = HelpPath
     End Sub
 End Class
