@@ -9,7 +9,7 @@ Public Class frmMenu
     Private Declare Function CreateCompatibleBitmap Lib "GDI32" (ByVal hDC As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer) As Integer
     Private Declare Function GetDeviceCaps Lib "gdi32" (ByVal hdc As Integer, ByVal nIndex As Integer) As Integer
     Private Declare Function SelectObject Lib "GDI32" (ByVal hDC As Integer, ByVal hObject As Integer) As Integer
-    Private Declare Function BitBlt Lib "GDI32" (ByVal srchDC As Integer, ByVal srcX As Integer, ByVal srcY As Integer, ByVal srcW As Integer, ByVal srcH As Integer, ByVal desthDC As Integer, ByVal destX As Integer, ByVal destY As Integer, ByVal op As Integer) As Integer
+    Private Declare Function BitBlt Lib "GDI32" (ByVal desthDC As Integer, ByVal destX As Integer, ByVal destY As Integer, ByVal destW As Integer, ByVal destH As Integer, ByVal srchDC As Integer, ByVal srcX As Integer, ByVal srcY As Integer, ByVal op As Integer) As Integer
     Private Declare Function DeleteDC Lib "GDI32" (ByVal hDC As Integer) As Integer
     Private Declare Function DeleteObject Lib "GDI32" (ByVal hObj As Integer) As Integer
     Private Const SRCCOPY As Integer = &HCC0020
@@ -158,8 +158,7 @@ Public Class frmMenu
 
         HPic = CreateCompatibleBitmap(hDc, nW, nH)
         oldBitmap = SelectObject(hMDC, HPic)
-        ' The first handle is the destination, whatever the parameter names say. The memory DC
-        ' receives nW x nH pixels read from the screen, starting at XX,YY.
+        ' The memory DC receives nW x nH pixels read from the screen, starting at XX,YY.
         R = BitBlt(hMDC, 0, 0, nW, nH, hDc, XX, YY, SRCCOPY)
         ' The bitmap is swapped back out of the memory DC before conversion. This returns it to a
         ' state where Image.FromHbitmap can read it.
